@@ -60,7 +60,7 @@ Public Class FrEtiquetas
         Try
             ' The table and the list are emptied first so that reloading a format does not append
             ' duplicate rows.
-            SYSDBA.Tables("Formato").Clear()
+            SYSDBA.Tables("FtoEtiqueta").Clear()
             Me.ListViewCampos.Items.Clear()
             ' SELECT TODAS LAS 
             FbComando.Parameters.Clear()
@@ -68,15 +68,15 @@ Public Class FrEtiquetas
             FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
             FbDatos.SelectCommand = FbComando
             FbComando.ExecuteNonQuery()
-            FbDatos.Fill(SYSDBA, "Formato")
+            FbDatos.Fill(SYSDBA, "FtoEtiqueta")
             FbComando.Parameters.Clear()
-            If SYSDBA.Tables("Formato").Rows.Count > 0 Then
+            If SYSDBA.Tables("FtoEtiqueta").Rows.Count > 0 Then
                 ' Rows arrive in PARTIDA order. Define_Campo and Ver_Datos rely on this to map a
                 ' list index back to its Formato row.
-                For Fila As Integer = 0 To SYSDBA.Tables("Formato").Rows.Count - 1
+                For Fila As Integer = 0 To SYSDBA.Tables("FtoEtiqueta").Rows.Count - 1
                     Dim Item As New ListViewItem
-                    Item.Text = Me.SYSDBA.Tables("Formato").Rows(Fila)(10).ToString
-                    Item.SubItems.Add(Me.SYSDBA.Tables("Formato").Rows(Fila)(3).ToString)
+                    Item.Text = Me.SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(10).ToString
+                    Item.SubItems.Add(Me.SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(3).ToString)
                     Me.ListViewCampos.Items.Add(Item)
                 Next
             End If
@@ -262,13 +262,13 @@ Public Class FrEtiquetas
     ''' </summary>
     Private Sub Ver_Datos()
         ' ASIGNA VALORES DE LOS CAMPOS
-        TxtPosX.Text = SYSDBA.Tables("Formato").Rows(NumReg)(1).ToString
-        TxtPosY.Text = SYSDBA.Tables("Formato").Rows(NumReg)(2).ToString
-        TxtMostrarTexto.Text = SYSDBA.Tables("Formato").Rows(NumReg)(3).ToString
-        LstFuente.Text = SYSDBA.Tables("Formato").Rows(NumReg)(4).ToString
-        LstTamaño.Text = SYSDBA.Tables("Formato").Rows(NumReg)(5).ToString
-        TxtAncho.Text = SYSDBA.Tables("Formato").Rows(NumReg)(6).ToString
-        TxtAlto.Text = SYSDBA.Tables("Formato").Rows(NumReg)(7).ToString
+        TxtPosX.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(1).ToString
+        TxtPosY.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(2).ToString
+        TxtMostrarTexto.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(3).ToString
+        LstFuente.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(4).ToString
+        LstTamaño.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(5).ToString
+        TxtAncho.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(6).ToString
+        TxtAlto.Text = SYSDBA.Tables("FtoEtiqueta").Rows(NumReg)(7).ToString
     End Sub
 
     Private Sub ListViewCampos_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListViewCampos.SelectedIndexChanged
@@ -294,12 +294,12 @@ Public Class FrEtiquetas
         ' One Try covers the whole loop, so an error in any field stops the remaining fields from
         ' drawing and shows a single warning.
         Try
-            For Fila As Integer = 0 To SYSDBA.Tables("Formato").Rows.Count - 1
-                Xpos = SYSDBA.Tables("Formato").Rows(Fila)(1).ToString
-                Ypos = SYSDBA.Tables("Formato").Rows(Fila)(2).ToString
-                LgoW = SYSDBA.Tables("Formato").Rows(Fila)(6).ToString
-                LgoH = SYSDBA.Tables("Formato").Rows(Fila)(7).ToString
-                ImpCadena = SYSDBA.Tables("Formato").Rows(Fila)(3).ToString
+            For Fila As Integer = 0 To SYSDBA.Tables("FtoEtiqueta").Rows.Count - 1
+                Xpos = SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(1).ToString
+                Ypos = SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(2).ToString
+                LgoW = SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(6).ToString
+                LgoH = SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(7).ToString
+                ImpCadena = SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(3).ToString
                 ' Mid is 1-based. Fields whose text starts with "{IMG:" are logos; every other
                 ' field is text, a barcode, a line or a box.
                 If Mid(ImpCadena, 1, 5) <> "{IMG:" Then
@@ -307,12 +307,12 @@ Public Class FrEtiquetas
                     ' A new StringFormat is made for each field, so a vertical direction set for
                     ' one field does not carry over to the next.
                     Orientacion = New StringFormat
-                    If My.Settings.RotEtiqueta = "Horizontal" And SYSDBA.Tables("Formato").Rows(Fila)(3).ToString = "0" Then
+                    If My.Settings.RotEtiqueta = "Horizontal" And SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(3).ToString = "0" Then
                         Orientacion.FormatFlags = StringFormatFlags.DirectionVertical
                     End If
                     ' The size text from column 5 is converted to a number here, so an empty size
                     ' raises an error.
-                    printFont = New Font(SYSDBA.Tables("Formato").Rows(Fila)(4).ToString, SYSDBA.Tables("Formato").Rows(Fila)(5).ToString)
+                    printFont = New Font(SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(4).ToString, SYSDBA.Tables("FtoEtiqueta").Rows(Fila)(5).ToString)
 
                     ' IMPRIME VISTA PREVIA
                     If VistaPrevia = True Then

@@ -4,7 +4,7 @@ Partial Module Startup
 
     Public Function Encriptar(Input As String) As String
         Dim InitializationVector() As Byte = System.Text.Encoding.ASCII.GetBytes("NCC-1701")
-        Dim key() As Byte = System.Convert.FromBase64String("BASE64_TRIPLEDES_KEY_PLACEHOLDER")
+        Dim key() As Byte = System.Convert.FromBase64String("nUV3F5VShKpbS8tUCTw/f9oXOYoLCURR")
         Dim bytes() As Byte = System.Text.Encoding.UTF8.GetBytes(Input)
         Dim tripleDes As New TripleDESCryptoServiceProvider With {
             .Key = key,
@@ -16,7 +16,7 @@ Partial Module Startup
 
     Public Function Desencriptar(Input As String) As String
         Dim InitializationVector() As Byte = System.Text.Encoding.ASCII.GetBytes("NCC-1701")
-        Dim key() As Byte = System.Convert.FromBase64String("BASE64_TRIPLEDES_KEY_PLACEHOLDER")
+        Dim key() As Byte = System.Convert.FromBase64String("nUV3F5VShKpbS8tUCTw/f9oXOYoLCURR")
         Dim bytes() As Byte = System.Convert.FromBase64String(Input)
         Dim tripleDes As New TripleDESCryptoServiceProvider With {
             .Key = key,

@@ -378,7 +378,7 @@ Module Startup
     Public Function Encriptar(ByVal Input As String) As String
         Dim key() As Byte = System.Text.Encoding.ASCII.GetBytes("NCC-1701")
         Dim des As New System.Security.Cryptography.TripleDESCryptoServiceProvider
-        des.Key = System.Convert.FromBase64String("CLAVE_3DES_BASE64_AQUI")
+        des.Key = System.Convert.FromBase64String("nUV3F5VShKpbS8tUCTw/f9oXOYoLCURR")
         des.IV = key
         Dim data() As Byte = System.Text.Encoding.UTF8.GetBytes(Input)
         Return System.Convert.ToBase64String(des.CreateEncryptor().TransformFinalBlock(data, 0, data.Length))
@@ -391,7 +391,7 @@ Module Startup
     Public Function Desencriptar(ByVal Input As String) As String
         Dim key() As Byte = System.Text.Encoding.ASCII.GetBytes("NCC-1701")
         Dim des As New System.Security.Cryptography.TripleDESCryptoServiceProvider
-        des.Key = System.Convert.FromBase64String("CLAVE_3DES_BASE64_AQUI")
+        des.Key = System.Convert.FromBase64String("nUV3F5VShKpbS8tUCTw/f9oXOYoLCURR")
         des.IV = key
         Dim data() As Byte = System.Convert.FromBase64String(Input)
         Return System.Text.Encoding.UTF8.GetString(des.CreateDecryptor().TransformFinalBlock(data, 0, data.Length))

@@ -43,6 +43,66 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Descripcion() As String
+            Get
+                Return CType(Me("Descripcion"),String)
+            End Get
+            Set
+                Me("Descripcion") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property NumPlu() As String
+            Get
+                Return CType(Me("NumPlu"),String)
+            End Get
+            Set
+                Me("NumPlu") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Tara() As String
+            Get
+                Return CType(Me("Tara"),String)
+            End Get
+            Set
+                Me("Tara") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Peso() As String
+            Get
+                Return CType(Me("Peso"),String)
+            End Get
+            Set
+                Me("Peso") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Vertical")>  _
+        Public Property RotEtiqueta() As String
+            Get
+                Return CType(Me("RotEtiqueta"),String)
+            End Get
+            Set
+                Me("RotEtiqueta") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
