@@ -23,7 +23,7 @@ FB_CLAVE=Etiquetas26
 if ! pgrep -x firebird >/dev/null; then
     mkdir -p /run/firebird3.0 && chown firebird:firebird /run/firebird3.0
     runuser -u firebird -- /usr/sbin/fbguard -daemon -forever
-    for i in $(seq 30); do echo "QUIT;" | isql-fb -q -user SYSDBA -password "$ISC_PASSWORD" localhost:employee >/dev/null 2>&1 && break; sleep 1; done
+    for i in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/3050) 2>/dev/null && break; sleep 1; done
 fi
 SYSDBA="isql-fb -q -user SYSDBA -password $ISC_PASSWORD"
 [ -f "$FB_BASEDATOS" ] && echo "DROP DATABASE;" | $SYSDBA "localhost:$FB_BASEDATOS"

@@ -114,7 +114,7 @@ Partial Class FrLicencia
         Me.TableLayoutPanel2.RowCount = 3
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
         Me.TableLayoutPanel2.Size = New System.Drawing.Size(444, 80)
         Me.TableLayoutPanel2.TabIndex = 2
         '
@@ -125,7 +125,7 @@ Partial Class FrLicencia
         Me.LbFecha.Font = New System.Drawing.Font("Consolas", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LbFecha.Location = New System.Drawing.Point(87, 60)
         Me.LbFecha.Name = "LbFecha"
-        Me.LbFecha.Size = New System.Drawing.Size(354, 20)
+        Me.LbFecha.Size = New System.Drawing.Size(354, 26)
         Me.LbFecha.TabIndex = 5
         Me.LbFecha.Text = "00/00/0000"
         Me.LbFecha.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

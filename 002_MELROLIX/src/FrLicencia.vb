@@ -84,10 +84,13 @@ Public Class FrLicencia
             'Programa activado
             My.Settings.Activado = True
             ' An already activated program closes the dialog during Load, before it is shown.
+            Dim frmRecuento As FrMain = New FrMain
+            frmRecuento.Show()
             Close()
         Else
             TmpFecha = Desencriptar(SYSDBA.Tables("Licencia").Rows(0)(4).ToString)
             LbFecha.Text = TmpFecha
+            FechaUso = TmpFecha
         End If
 
     End Sub
