@@ -165,34 +165,17 @@ Public Class FrEtiquetas
         PrintDocument1.PrinterSettings.PrinterName = Impresora
         ' PrintPage reads Item and VistaPrevia, so both are set before the preview is rebuilt.
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview()
         PrintPreviewControl1.Refresh()
     End Sub
 
-    Private Sub BindingNavigatorMoveNextItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorMoveNextItem.Click
-        Item = Val(BindingNavigatorPositionItem.Text) - 1
+    ' The navigator moves the position after the buttons' own Click handlers run, so the product
+    ' is taken once the position has changed.
+    Private Sub BindingSourceProductos_PositionChanged(sender As Object, e As EventArgs) Handles BindingSourceProductos.PositionChanged
+        Item = BindingSourceProductos.Position
         PrintDocument1.PrinterSettings.PrinterName = Impresora
         PrintPreviewControl1.Document = PrintDocument1
-        PrintPreviewControl1.Refresh()
-    End Sub
-
-    Private Sub BindingNavigatorMovePreviousItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorMovePreviousItem.Click
-        Item = Val(BindingNavigatorPositionItem.Text) - 1
-        PrintDocument1.PrinterSettings.PrinterName = Impresora
-        PrintPreviewControl1.Document = PrintDocument1
-        PrintPreviewControl1.Refresh()
-    End Sub
-
-    Private Sub BindingNavigatorMoveLastItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorMoveLastItem.Click
-        Item = Val(BindingNavigatorPositionItem.Text) - 1
-        PrintDocument1.PrinterSettings.PrinterName = Impresora
-        PrintPreviewControl1.Document = PrintDocument1
-        PrintPreviewControl1.Refresh()
-    End Sub
-
-    Private Sub BindingNavigatorMoveFirstItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorMoveFirstItem.Click
-        Item = Val(BindingNavigatorPositionItem.Text) - 1
-        PrintDocument1.PrinterSettings.PrinterName = Impresora
-        PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview()
         PrintPreviewControl1.Refresh()
     End Sub
 
@@ -283,6 +266,7 @@ Public Class FrEtiquetas
         VistaPrevia = False
         PrintDocument1.PrinterSettings.PrinterName = Impresora
         PrintPreviewControl1.Document = PrintDocument1
+        PrintPreviewControl1.InvalidatePreview()
         PrintPreviewControl1.Refresh()
     End Sub
 
@@ -403,6 +387,7 @@ Public Class FrEtiquetas
                                     MsgBox(ex1.Message)
                                 End Try
                         End Select
+                        If Codbar1 IsNot Nothing Then e.Graphics.DrawImage(Codbar1, Xpos, Ypos, LgoW, LgoH)
                     Else
                         'IMPRIME TEXTO
                         e.Graphics.DrawString(ImpCadena, printFont, Brushes.Black, Xpos, Ypos, Orientacion)
@@ -512,6 +497,7 @@ Public Class FrEtiquetas
                 FbComando.ExecuteNonQuery()
                 FbComando.Parameters.Clear()
                 MessageBox.Show("PROCESO TERMINADO CON EXITO..!", "Eliminar Campo", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Call Cargar_Formato()
             Catch ex As Exception
                 FbComando.Parameters.Clear()
                 MessageBox.Show(ex.Message, "Eliminar campo", MessageBoxButtons.OK, MessageBoxIcon.Error)
