@@ -88,6 +88,7 @@ Public Class FrMain
     End Sub
     Private Sub Activar_Plataforma()
         Try
+            PtoSerial.DisplayWindow = RTBDisplay
             PtoSerial.PortName = PtoPlataforma
             PtoSerial.BaudRate = BauPlataforma
             Select Case ParPlataforma
@@ -276,6 +277,7 @@ Public Class FrMain
         PrintPreviewControl1.AutoZoom = True
         Cargar_Produccion()
         If ListadoToolStripMenuItem.Checked = True Then
+            Mostrar_Partidas()
         End If
         Total_Peso()
         TxtPesoBascula.Text = "0.00"
@@ -325,6 +327,7 @@ Public Class FrMain
         If TxtDescripcion.Text <> Nothing And TxtNumPlu.Text <> Nothing Then
             PrintDocument1.PrinterSettings.PrinterName = Impresora
             PrintPreviewControl1.Document = PrintDocument1
+            PrintPreviewControl1.InvalidatePreview()
             PrintDocument1.Print()
         Else
             MessageBox.Show("SE REQUIERE IDENTIFICAR EL PRODUCTO, VUELVA A INTENTARLO", "Imprimir", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -375,7 +378,18 @@ Public Class FrMain
 #Region "Paltaforma"
 
     Private Sub mnuOpciones_Plataforma_Click(sender As Object, e As EventArgs) Handles mnuOpciones_Plataforma.Click
-
+        ' Only one device may hold PtoSerial, so the scale is released before the platform is
+        ' toggled.
+        If mnuOpciones_Báscula.Checked = True Then
+            Desactivar_Bascula()
+        End If
+        If mnuOpciones_Plataforma.Checked = True Then
+            Desactivar_Bascula()
+            mnuOpciones_Plataforma.Checked = False
+        Else
+            Activar_Plataforma()
+            mnuOpciones_Plataforma.Checked = True
+        End If
     End Sub
 
 #End Region
@@ -392,6 +406,7 @@ Public Class FrMain
         ListView1.BringToFront()
         EtiquetaToolStripMenuItem.Checked = False
         ListadoToolStripMenuItem.Checked = True
+        Mostrar_Partidas()
 
     End Sub
 #End Region
@@ -424,6 +439,7 @@ Public Class FrMain
             PrintPreviewControl1.AutoZoom = True
             Cargar_Produccion()
             If ListadoToolStripMenuItem.Checked = True Then
+                Mostrar_Partidas()
             Else
                 PrintPreviewControl1.BringToFront()
             End If
@@ -444,7 +460,7 @@ Public Class FrMain
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         'From View Catálogos
         OpcActiva = "PRODUCTOS"
-        StrCadena = TxtNumPlu.Text
+        Buscar = TxtNumPlu.Text
         Dim FrmConsulta As New FrConsulta
         If FrmConsulta.ShowDialog <> DialogResult.Cancel Then
             If FrmConsulta.DialogResult = DialogResult.OK Then
@@ -629,6 +645,17 @@ Public Class FrMain
                 ' otherwise travel with the next command.
                 FbComando.Parameters.Clear()
             End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono's MaskedTextBox raises no KeyPress, so Enter is handed to TxtNumPlu_KeyPress from
+    ''' KeyDown; the KeyPress that .NET would raise after it is suppressed.
+    ''' </summary>
+    Private Sub TxtNumPlu_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtNumPlu.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            TxtNumPlu_KeyPress(sender, New KeyPressEventArgs(Chr(13)))
         End If
     End Sub
 
