@@ -54,4 +54,13 @@ for i in $(seq 30); do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
 lpadmin -d PDF
 
+# --- MariaDB: origen de la importación por MySQL -------------------------------------------------
+pgrep -x mariadbd >/dev/null || service mariadb start
+mysql < instalacion/origen_mysql.sql
+
+# --- Sustituto de SQL Server (stubs/servidor_tds.py) en 127.0.0.1:1433 -----------------------------
+pkill -f stubs/servidor_tds.py || true
+nohup python3 stubs/servidor_tds.py --datos instalacion/origen_sqlserver.sql > /tmp/servidor_tds.log 2>&1 &
+for i in $(seq 30); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.5; done
+
 echo "Listo: base de datos $FB_BASEDATOS, usuario $FB_USUARIO, código de bloqueo $CODIGO."

@@ -9,6 +9,8 @@ Imports System.Threading
 Public Module Interfaz
     ''' <summary>Textos de los cuadros de mensaje contestados, en orden.</summary>
     Public Mensajes As New List(Of String)
+    ''' <summary>Fallas dentro de las acciones sobre los formularios; Limpiar las informa.</summary>
+    Public Errores As New List(Of Exception)
     Private ReadOnly Pendientes As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     <ThreadStatic> Private Reloj As System.Windows.Forms.Timer
 
@@ -59,7 +61,16 @@ Public Module Interfaz
                 Pendientes.Remove(Pendiente)
                 Atendidos.Add(f)
                 Dim forma = f
-                f.BeginInvoke(Sub() Pendiente.Value.Invoke(forma))
+                f.BeginInvoke(Sub()
+                                  Try
+                                      Pendiente.Value.Invoke(forma)
+                                  Catch ex As Exception
+                                      Errores.Add(ex)
+                                      forma.Close()
+                                  Finally
+                                      Atendidos.Remove(forma)
+                                  End Try
+                              End Sub)
             ElseIf f.GetType().Name = "MessageBoxForm" Then
                 Atendidos.Add(f)
                 Mensajes.Add(TextoMensaje(f))
@@ -89,6 +100,11 @@ Public Module Interfaz
             f.Close()
         Next
         Application.DoEvents()
+        If Errores.Count > 0 Then
+            Dim Falla = Errores(0)
+            Errores.Clear()
+            Throw New Exception("Falla en un formulario: " & Falla.ToString())
+        End If
     End Sub
 
     ''' <summary>Invoca un método privado del formulario, como lo hace su evento.</summary>
@@ -96,8 +112,24 @@ Public Module Interfaz
         Return objeto.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(objeto, argumentos)
     End Function
 
-    ''' <summary>Lee un campo privado.</summary>
+    ''' <summary>Lee un campo privado, también de una clase base.</summary>
     Public Function Campo(objeto As Object, nombre As String) As Object
-        Return objeto.GetType().GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(objeto)
+        Dim Tipo = objeto.GetType()
+        Do While Tipo.GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance) Is Nothing
+            Tipo = Tipo.BaseType
+        Loop
+        Return Tipo.GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(objeto)
     End Function
+
+    ''' <summary>Cuando se abra el diálogo de archivos, elige Ruta y lo acepta.</summary>
+    Public Sub ElegirArchivo(Dialogo As FileDialog, Ruta As String)
+        Agregar(Function(f) f Is Campo(Dialogo, "form"),
+                Sub(f)
+                    CType(Campo(Dialogo, "fileNameComboBox"), ComboBox).Text = Ruta
+                    ' Como un usuario, deja que el diálogo termine de mostrar la carpeta: el hilo
+                    ' de miniaturas de Mono se traba con un clic inmediato en Abrir.
+                    Esperar(Function() False, 1)
+                    CType(Campo(Dialogo, "openSaveButton"), Button).PerformClick()
+                End Sub)
+    End Sub
 End Module

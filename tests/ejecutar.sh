@@ -7,7 +7,7 @@ dotnet build Pruebas.vbproj -nologo -v q || exit 1
 RUNNER=$(ls "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 cd bin/Debug/net48
 LANG=es_MX.UTF-8 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" \
-    mono "$RUNNER" Pruebas.dll -verbose "$@" 2>&1 | grep -v -e "Gtk-WARNING" -e "fallback 'C' locale" -e "X locale modifiers" | tee salida.txt
+    mono "$RUNNER" Pruebas.dll -verbose "$@" 2>&1 | grep --line-buffered -v -e "Gtk-WARNING" -e "fallback 'C' locale" -e "X locale modifiers" | tee salida.txt
 RC=${PIPESTATUS[0]}
 RESUMEN=$(grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" salida.txt | tail -1)
 read -r TOTAL ERRORES FALLAS OMITIDAS <<< "$(echo "$RESUMEN" | tr -dc '0-9 ' | tr -s ' ')"

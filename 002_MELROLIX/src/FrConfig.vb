@@ -225,6 +225,7 @@ Public Class FrConfig
                 FbComando.CommandText = "DELETE FROM LOGOS WHERE IDLOGO=" & ItemLogo
                 FbDatos.DeleteCommand = FbComando
                 FbComando.ExecuteNonQuery()
+                FbTran.CommitRetaining()
                 MessageBox.Show("PROCESO TERMINADO CON EXITO..!", "Eliminar logo", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 TxtNomImagen.Text = Nothing
                 Cargar_Imagenes()
@@ -266,13 +267,13 @@ Public Class FrConfig
                     FbComando.Parameters.Add("@imagen", FbDbType.Binary).Value = byteimagen
                     FbDatos.InsertCommand = FbComando
                     FbComando.ExecuteNonQuery()
-                    FbTran.Commit()
+                    FbTran.CommitRetaining()
                 Else
                     FbComando.Parameters.Clear()
                     FbComando.CommandText = "UPDATE LOGOS SET IMAGEN= @imagen WHERE IDLOGO=" & ItemLogo & ""
                     FbComando.Parameters.Add("@imagen", FbDbType.Binary).Value = byteimagen
                     FbComando.ExecuteNonQuery()
-                    FbTran.Commit()
+                    FbTran.CommitRetaining()
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -338,6 +339,7 @@ Public Class FrConfig
             FbDatos.UpdateCommand = FbComando
             FbComando.ExecuteNonQuery()
             FbComando.Parameters.Clear()
+            FbTran.CommitRetaining()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error al guardar cambios", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -409,6 +411,12 @@ Public Class FrConfig
     End Sub
 
     Private Sub NumDigPiezas_LostFocus(sender As Object, e As EventArgs) Handles NumDigPiezas.LostFocus
+        Guardar_Cambios("DIGPIEZAS", NumDigPiezas.Text, "CADENA")
+    End Sub
+
+    Private Sub ComboBox1_LostFocus(sender As Object, e As EventArgs) Handles ComboBox1.LostFocus
+        ' Like the label format, the logo is stored as its index in the list.
+        Guardar_Cambios("LOGO", ComboBox1.SelectedIndex, "CADENA")
     End Sub
 
     Private Sub TxtServidor_LostFocus(sender As Object, e As EventArgs) Handles TxtServidor.LostFocus

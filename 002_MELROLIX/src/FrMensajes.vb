@@ -42,6 +42,8 @@ Public Class FrMensajes
 
       If UsarODBC = True Then
       End If
+      ' The imported rows last only once FbTran is committed.
+      FbTran.CommitRetaining()
 
     Catch ex As Exception
       RTBDisplay.AppendText(ex.Message & vbCrLf)

@@ -1,0 +1,5 @@
+-- Datos propios del sustituto de SQL Server (stubs/servidor_tds.py): productos que la estación
+-- importa con QRYPRODUCTOS cuando USARSQL es SI.
+CREATE TABLE PRODUCTOS (CODIGO INTEGER PRIMARY KEY, DESCRIPCION TEXT);
+INSERT INTO PRODUCTOS VALUES (301, 'FILETE DE RES');
+INSERT INTO PRODUCTOS VALUES (302, 'CARNE MOLIDA');

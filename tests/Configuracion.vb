@@ -1,0 +1,226 @@
+Imports MELROLIX
+Imports FirebirdSql.Data.FirebirdClient
+
+''' <summary>
+''' Parte 002: configuración (M11) e importación de datos (M12), en FrMain abierto detrás de la
+''' comprobación de la licencia tras los pasos de arranque del programa.
+''' </summary>
+Public Class Configuracion
+    Implements IDisposable
+
+    Public Sub New()
+        Vigilar()
+        Arrancar()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Limpiar()
+    End Sub
+
+    ''' <summary>Los pasos de arranque de My.Application: otra conexión, como al volver a arrancar.</summary>
+    Private Shared Sub Arrancar()
+        Invocar(New MELROLIX.My.MyApplication(), "MyApplication_Startup", Nothing, Nothing)
+    End Sub
+
+    Private Shared Function Consultar(Sql As String) As Object
+        FbComando.Parameters.Clear()
+        FbComando.CommandText = Sql
+        Return FbComando.ExecuteScalar()
+    End Function
+
+    Private Shared Function Tabla(Sql As String) As DataTable
+        Dim Datos As New DataTable
+        FbComando.Parameters.Clear()
+        FbComando.CommandText = Sql
+        FbDatos.SelectCommand = FbComando
+        FbDatos.Fill(Datos)
+        Return Datos
+    End Function
+
+    ''' <summary>Vuelve a poner filas guardadas antes de la prueba (datos de demostración).</summary>
+    Private Shared Sub Reponer(Nombre As String, Filas As DataTable)
+        Consultar("DELETE FROM " & Nombre)
+        For Each Fila As DataRow In Filas.Rows
+            FbComando.CommandText = "INSERT INTO " & Nombre & " VALUES(" & String.Join(",", Filas.Columns.Cast(Of DataColumn).Select(Function(c) "@" & c.ColumnName)) & ")"
+            FbComando.Parameters.Clear()
+            For Each Columna As DataColumn In Filas.Columns
+                FbComando.Parameters.AddWithValue("@" & Columna.ColumnName, Fila(Columna))
+            Next
+            FbComando.ExecuteNonQuery()
+        Next
+        FbComando.Parameters.Clear()
+        FbTran.CommitRetaining()
+    End Sub
+
+    ''' <summary>Opciones > Configurar: FrLogin con el usuario y la contraseña, luego FrConfig.</summary>
+    Private Shared Sub Configurar(Forma As FrMain, Accion As Action(Of FrConfig))
+        AlAbrir(Of FrLogin)(Sub(f)
+                                f.TxtUsuario.Text = Usuario
+                                f.TxtContraseña.Text = Contraseña
+                                f.OK_Button.PerformClick()
+                            End Sub)
+        AlAbrir(Of FrConfig)(Sub(f)
+                                 Accion(f)
+                                 If f.Visible Then f.OK_Button.PerformClick()
+                             End Sub)
+        Forma.mnuOpciones_Configurar.PerformClick()
+    End Sub
+
+    Private Shared Sub Cambiar(Control As Control, Valor As String)
+        Control.Text = Valor
+        Invocar(Control, "OnLostFocus", EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Imagen(Archivo As String, Color As Color) As String
+        Using Dibujo As New Bitmap(40, 20)
+            Graphics.FromImage(Dibujo).Clear(Color)
+            Dibujo.Save(Archivo, Imaging.ImageFormat.Png)
+        End Using
+        Return Archivo
+    End Function
+
+    ''' <summary>M11: FrConfig muestra PARAMETROS; lo cambiado sigue ahí al volver a arrancar.</summary>
+    <Fact>
+    Public Sub M11_Configuracion_muestra_y_guarda_los_parametros()
+        Dim Antes = Tabla("SELECT * FROM PARAMETROS")
+        Try
+            Dim Forma As New FrMain
+            Forma.Show()
+            Dim Mostrado As New List(Of String)
+            Configurar(Forma, Sub(f)
+                                  Mostrado.AddRange({f.TxtSucursal.Text, f.CBPtoBascula.Text, f.CBImpresora.Text, f.NumDigPeso.Text, f.CBFtoEtiqueta.Text, f.ComboBox1.Text, f.TxtQryTaras.Text})
+                                  Mostrado.Add(f.ListViewDatos.Items(0).SubItems(1).Text)
+                                  Cambiar(f.CBImpresora, "OTRA")
+                                  Cambiar(f.CBPtoBascula, "/tmp/ttyOTRA")
+                                  Cambiar(f.NumDigPiezas, "5")
+                                  f.CBFtoEtiqueta.SelectedIndex = 1
+                                  Invocar(f.CBFtoEtiqueta, "OnLostFocus", EventArgs.Empty)
+                                  f.ChkUsarPlataforma.Checked = False
+                              End Sub)
+            Assert.Equal({"01", "/tmp/ttyBASCULA", "PDF", "7", "CAJA 100 X 80", "LOGO", "SELECT IDTARA, PESO, DESCRIPCION FROM TARAS ORDER BY IDTARA", "EAN13"}, Mostrado)
+            Assert.Empty(Mensajes)
+            Forma.Close()
+
+            Arrancar()
+            Cargar_Parametros()
+            Assert.Equal({"OTRA", "/tmp/ttyOTRA", "5", "1"}, {Impresora, PtoBascula, CStr(DigPiezas), FtoEtiqueta})
+            Assert.False(ActPlataforma)
+        Finally
+            Reponer("PARAMETROS", Antes)
+            Cargar_Parametros()
+        End Try
+    End Sub
+
+    ''' <summary>M11: logos agregados desde un archivo, reemplazados y borrados, en la lista y la imagen,
+    ''' y así siguen al volver a arrancar.</summary>
+    <Fact>
+    Public Sub M11_Logos_se_agregan_reemplazan_y_borran()
+        Dim Nombre = "logo" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".png"
+        Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "logos_" & Nombre)).FullName
+        Dim Rojo = Imagen(IO.Path.Combine(Carpeta, Nombre), Drawing.Color.Red)
+        Dim Verde = Imagen(IO.Path.Combine(Carpeta, "verde.png"), Drawing.Color.Green)
+        Dim Forma As New FrMain
+        Forma.Show()
+        Dim Config As New FrConfig
+        Config.Show()
+        Config.TabControl1.SelectedTab = CType(Config.Button1.Parent.Parent, TabPage)
+        Config.OpenFileDialog1.InitialDirectory = Carpeta
+        Dim Logo = Function() Config.ListView1.Items.Cast(Of ListViewItem).SingleOrDefault(Function(i) i.SubItems(1).Text = Nombre)
+        Dim Pixel = Function() CType(Config.PictureBox1.Image, Bitmap).GetPixel(5, 5).ToArgb()
+        ElegirArchivo(Config.OpenFileDialog1, Rojo)
+        Config.Button1.PerformClick()
+        Logo().Selected = True
+        Assert.Equal(Drawing.Color.Red.ToArgb(), Pixel())
+        ElegirArchivo(Config.OpenFileDialog1, Verde)
+        Config.Button1.PerformClick()
+        Logo().Selected = False
+        Logo().Selected = True
+        Assert.Equal(Drawing.Color.Green.ToArgb(), Pixel())
+        Config.Close()
+        Arrancar()
+        Assert.NotNull(Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
+
+        Config = New FrConfig
+        Config.Show()
+        Config.TabControl1.SelectedTab = CType(Config.Button3.Parent.Parent, TabPage)
+        Logo().Selected = True
+        Contestar(DialogResult.Yes)
+        Config.Button3.PerformClick()
+        Assert.Null(Logo())
+        Assert.Equal({"¿ESTA SEGURO DE ELIMINAR ESTA IMAGEN?", "PROCESO TERMINADO CON EXITO..!"}, Mensajes)
+        Arrancar()
+        Assert.Null(Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
+    End Sub
+
+    ''' <summary>Herramientas > Importar datos, por FrMensajes; devuelve lo que mostró.</summary>
+    Private Shared Function Importar(Forma As FrMain) As String
+        Dim Mensaje As FrMensajes = Nothing
+        AlAbrir(Of FrMensajes)(Sub(f) Mensaje = f)
+        Forma.ImportarDatosToolStripMenuItem.PerformClick()
+        Return Mensaje.RTBDisplay.Text
+    End Function
+
+    ''' <summary>M12: productos y taras se reemplazan con los de MySQL y siguen ahí al volver a arrancar.</summary>
+    <Fact>
+    Public Sub M12_Importar_productos_y_taras_de_MySQL()
+        Dim Productos = Tabla("SELECT * FROM PRODUCTOS"), Taras = Tabla("SELECT * FROM TARA")
+        Try
+            Dim Forma As New FrMain
+            Forma.Show()
+            Dim Texto = Importar(Forma)
+            Assert.Contains("Código:0201-PIERNA DE CERDO", Texto)
+            Assert.Contains("Código Tara:0012-1.50Kg", Texto)
+            Assert.Empty(Mensajes)
+            Arrancar()
+            Assert.Equal({"201|201|PIERNA DE CERDO", "202|202|LOMO DE CERDO", "203|203|COSTILLA DE CERDO"},
+                         Tabla("SELECT IDPROD, CODIGO, DESCRIPCION FROM PRODUCTOS ORDER BY IDPROD").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+            Assert.Equal({"11|0.95|CAJA DE CARTON", "12|1.5|CAJA GRANDE"},
+                         Tabla("SELECT IDTARA, PESO, DESCRIPCION FROM TARA ORDER BY IDTARA").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Finally
+            Reponer("PRODUCTOS", Productos)
+            Reponer("TARA", Taras)
+        End Try
+    End Sub
+
+    ''' <summary>Con QRYPRODUCTOS y QRYTARAS vacías no se importa nada.</summary>
+    <Fact>
+    Public Sub Sin_consultas_no_se_importa_nada()
+        Dim Productos = Consultar("SELECT COUNT(*) FROM PRODUCTOS")
+        Dim Forma As New FrMain
+        Forma.Show()
+        QryProductos = "" : QryTaras = ""
+        AlAbrir(Of FrMensajes)(Sub(f)
+                                   Esperar(Function() Not f.TimerConecta.Enabled)
+                                   f.Close()
+                               End Sub)
+        Forma.ImportarDatosToolStripMenuItem.PerformClick()
+        Arrancar()
+        Assert.Equal(Productos, Consultar("SELECT COUNT(*) FROM PRODUCTOS"))
+    End Sub
+
+    ''' <summary>M12: con USARSQL, los productos vienen del servidor SQL (el sustituto TDS de stubs/).</summary>
+    <Fact>
+    Public Sub M12_Importar_productos_de_SQL_Server()
+        Dim Productos = Tabla("SELECT * FROM PRODUCTOS")
+        Try
+            Dim Forma As New FrMain
+            Forma.Show()
+            UsarSQL = True : UsarMySQL = False
+            Dim Texto As String = Nothing
+            AlAbrir(Of FrMensajes)(Sub(f)
+                                       Esperar(Function() f.RTBDisplay.Text.Contains("Proceso finalizado"), 20)
+                                       Texto = f.RTBDisplay.Text
+                                       f.Close()
+                                   End Sub)
+            Forma.ImportarDatosToolStripMenuItem.PerformClick()
+            Assert.Contains("Código:0301-FILETE DE RES", Texto)
+            Assert.Empty(Mensajes)
+            Arrancar()
+            Assert.Equal({"301|FILETE DE RES", "302|CARNE MOLIDA"},
+                         Tabla("SELECT CODIGO, DESCRIPCION FROM PRODUCTOS ORDER BY CODIGO").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
+        Finally
+            Reponer("PRODUCTOS", Productos)
+            Cargar_Parametros()
+        End Try
+    End Sub
+End Class
