@@ -10,23 +10,12 @@ Public Class Configuracion
 
     Public Sub New()
         Vigilar()
-        Arrancar()
+        Estacion.Arrancar()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Limpiar()
     End Sub
-
-    ''' <summary>Los pasos de arranque de My.Application: otra conexión, como al volver a arrancar.</summary>
-    Private Shared Sub Arrancar()
-        Invocar(New MELROLIX.My.MyApplication(), "MyApplication_Startup", Nothing, Nothing)
-    End Sub
-
-    Private Shared Function Consultar(Sql As String) As Object
-        FbComando.Parameters.Clear()
-        FbComando.CommandText = Sql
-        Return FbComando.ExecuteScalar()
-    End Function
 
     Private Shared Function Tabla(Sql As String) As DataTable
         Dim Datos As New DataTable
@@ -39,7 +28,7 @@ Public Class Configuracion
 
     ''' <summary>Vuelve a poner filas guardadas antes de la prueba (datos de demostración).</summary>
     Private Shared Sub Reponer(Nombre As String, Filas As DataTable)
-        Consultar("DELETE FROM " & Nombre)
+        Estacion.Consultar("DELETE FROM " & Nombre)
         For Each Fila As DataRow In Filas.Rows
             FbComando.CommandText = "INSERT INTO " & Nombre & " VALUES(" & String.Join(",", Filas.Columns.Cast(Of DataColumn).Select(Function(c) "@" & c.ColumnName)) & ")"
             FbComando.Parameters.Clear()
@@ -101,7 +90,7 @@ Public Class Configuracion
             Assert.Empty(Mensajes)
             Forma.Close()
 
-            Arrancar()
+            Estacion.Arrancar()
             Cargar_Parametros()
             Assert.Equal({"OTRA", "/tmp/ttyOTRA", "5", "1"}, {Impresora, PtoBascula, CStr(DigPiezas), FtoEtiqueta})
             Assert.False(ActPlataforma)
@@ -137,8 +126,8 @@ Public Class Configuracion
         Logo().Selected = True
         Assert.Equal(Drawing.Color.Green.ToArgb(), Pixel())
         Config.Close()
-        Arrancar()
-        Assert.NotNull(Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
+        Estacion.Arrancar()
+        Assert.NotNull(Estacion.Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
 
         Config = New FrConfig
         Config.Show()
@@ -148,8 +137,8 @@ Public Class Configuracion
         Config.Button3.PerformClick()
         Assert.Null(Logo())
         Assert.Equal({"¿ESTA SEGURO DE ELIMINAR ESTA IMAGEN?", "PROCESO TERMINADO CON EXITO..!"}, Mensajes)
-        Arrancar()
-        Assert.Null(Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
+        Estacion.Arrancar()
+        Assert.Null(Estacion.Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
     End Sub
 
     ''' <summary>Herramientas > Importar datos, por FrMensajes; devuelve lo que mostró.</summary>
@@ -171,7 +160,7 @@ Public Class Configuracion
             Assert.Contains("Código:0201-PIERNA DE CERDO", Texto)
             Assert.Contains("Código Tara:0012-1.50Kg", Texto)
             Assert.Empty(Mensajes)
-            Arrancar()
+            Estacion.Arrancar()
             Assert.Equal({"201|201|PIERNA DE CERDO", "202|202|LOMO DE CERDO", "203|203|COSTILLA DE CERDO"},
                          Tabla("SELECT IDPROD, CODIGO, DESCRIPCION FROM PRODUCTOS ORDER BY IDPROD").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
             Assert.Equal({"11|0.95|CAJA DE CARTON", "12|1.5|CAJA GRANDE"},
@@ -185,7 +174,7 @@ Public Class Configuracion
     ''' <summary>Con QRYPRODUCTOS y QRYTARAS vacías no se importa nada.</summary>
     <Fact>
     Public Sub Sin_consultas_no_se_importa_nada()
-        Dim Productos = Consultar("SELECT COUNT(*) FROM PRODUCTOS")
+        Dim Productos = Estacion.Consultar("SELECT COUNT(*) FROM PRODUCTOS")
         Dim Forma As New FrMain
         Forma.Show()
         QryProductos = "" : QryTaras = ""
@@ -194,8 +183,8 @@ Public Class Configuracion
                                    f.Close()
                                End Sub)
         Forma.ImportarDatosToolStripMenuItem.PerformClick()
-        Arrancar()
-        Assert.Equal(Productos, Consultar("SELECT COUNT(*) FROM PRODUCTOS"))
+        Estacion.Arrancar()
+        Assert.Equal(Productos, Estacion.Consultar("SELECT COUNT(*) FROM PRODUCTOS"))
     End Sub
 
     ''' <summary>M12: con USARSQL, los productos vienen del servidor SQL (el sustituto TDS de stubs/).</summary>
@@ -215,7 +204,7 @@ Public Class Configuracion
             Forma.ImportarDatosToolStripMenuItem.PerformClick()
             Assert.Contains("Código:0301-FILETE DE RES", Texto)
             Assert.Empty(Mensajes)
-            Arrancar()
+            Estacion.Arrancar()
             Assert.Equal({"301|FILETE DE RES", "302|CARNE MOLIDA"},
                          Tabla("SELECT CODIGO, DESCRIPCION FROM PRODUCTOS ORDER BY CODIGO").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)))
         Finally

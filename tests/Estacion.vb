@@ -9,7 +9,12 @@ Public Class Estacion
 
     Public Sub New()
         Vigilar()
-        ' Los pasos de arranque de My.Application: registro, conexión y código de bloqueo.
+        Arrancar()
+    End Sub
+
+    ''' <summary>Los pasos de arranque de My.Application: registro, conexión (otra, como al volver a
+    ''' arrancar) y código de bloqueo.</summary>
+    Friend Shared Sub Arrancar()
         Invocar(New MELROLIX.My.MyApplication(), "MyApplication_Startup", Nothing, Nothing)
     End Sub
 
@@ -17,7 +22,7 @@ Public Class Estacion
         Limpiar()
     End Sub
 
-    Private Shared Function Consultar(Sql As String) As Object
+    Friend Shared Function Consultar(Sql As String) As Object
         FbComando.Parameters.Clear()
         FbComando.CommandText = Sql
         Return FbComando.ExecuteScalar()
@@ -182,7 +187,7 @@ Public Class Estacion
         Assert.Contains("NETO: 10.00 KG", TextoPdf(Pdf))
 
         Forma.Close()
-        Invocar(New MELROLIX.My.MyApplication(), "MyApplication_Startup", Nothing, Nothing)
+        Arrancar()
         Forma = AbrirEstacion()
         Assert.Equal(CStr(Antes + 1), Forma.LbNumCajas.Text)
         Forma.TxtNumPlu.Text = "104"
@@ -253,6 +258,7 @@ Public Class Estacion
         Forma.TxtNumPlu.Text = "101"
         Forma.TxtDescripcion.Text = "POLLO ENTERO"
         Forma.cmdAceptar.PerformClick()
+        Forma.ListadoToolStripMenuItem.PerformClick()
         Forma.ListadoToolStripMenuItem.PerformClick()
         Assert.Equal(Cajas(), Forma.ListView1.Items.Count)
         Assert.True(Forma.ListView1.Items.Count > 0)

@@ -572,6 +572,8 @@ Public Class FrMain
 
     Private Sub Mostrar_Partidas()
         Dim item As ListViewItem
+        ' Listado can be chosen again while it is showing, so the list is emptied first.
+        ListView1.Items.Clear()
         If SYSDBA.Tables("Produccion").Rows.Count > 0 Then
             For I As Integer = 0 To SYSDBA.Tables("Produccion").Rows.Count - 1
                 item = New ListViewItem
