@@ -89,7 +89,7 @@ Public Class Editor
     End Function
 
     ''' <summary>Crea un formato por FrNvoEtiq (Nuevo) y devuelve su número, como lo lista FrListaEtiquetas.</summary>
-    Private Function NuevoFormato(Forma As FrEtiquetas, Descripcion As String) As String
+    Private Function NuevoFormato(Forma As FrEtiquetas, Descripcion As String, Optional Unidades As String = "mm", Optional Orientacion As String = "Vertical") As String
         Dim Impresoras As New List(Of String)
         AlAbrir(Of FrNvoEtiq)(Sub(f)
                                   Impresoras.AddRange(f.CBImpresoras.Items.Cast(Of String))
@@ -97,8 +97,8 @@ Public Class Editor
                                   f.TxtDescripcion.Text = Descripcion
                                   f.TxtAncho.Text = "100"
                                   f.TxtLargo.Text = "80"
-                                  f.CBUnidades.Text = "mm"
-                                  f.CBOrientacion.Text = "Vertical"
+                                  f.CBUnidades.Text = Unidades
+                                  f.CBOrientacion.Text = Orientacion
                                   f.OK_Button.PerformClick()
                               End Sub)
         Forma.ToolStripNuevo.PerformClick()
@@ -209,6 +209,56 @@ Public Class Editor
         Assert.Equal({"¿ESTA SEGURO DE BORRAR ESTE CAMPO", "PROCESO TERMINADO CON EXITO..!"}, Mensajes)
         Assert.Equal(9, Textos(Forma).Count)
         Assert.DoesNotContain("{RECUADRO}", Textos(Forma).Take(5))
+    End Sub
+
+    ''' <summary>Nuevo con un formato abierto agrega otro formato; el abierto no cambia y sigue recibiendo campos.</summary>
+    <Fact>
+    Public Sub Nuevo_con_un_formato_abierto_agrega_otro_y_no_lo_cambia()
+        Dim Forma = AbrirEditor()
+        Dim Nombre = "ABIERTO " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim Abierto = NuevoFormato(Forma, Nombre)
+        AbrirFormato(Forma, Abierto)
+        Dim Otro = NuevoFormato(Forma, Nombre & " OTRO")
+        Assert.NotEqual(Abierto, Otro)
+        Assert.Equal(Nombre, Listar(Forma).First(Function(i) i.Text = Abierto).SubItems(1).Text)
+        Forma.TextoToolStripMenuItem.PerformClick()
+        Assert.Equal({"SIN USO"}, Textos(Forma))
+        Assert.Empty(Mensajes)
+    End Sub
+
+    ''' <summary>La lista muestra las unidades y la orientación de cada formato, y Editar las conserva.</summary>
+    <Fact>
+    Public Sub La_lista_muestra_y_Editar_conserva_unidades_y_orientacion()
+        Dim Forma = AbrirEditor()
+        Dim Numero = NuevoFormato(Forma, "PULGADAS " & Guid.NewGuid().ToString("N").Substring(0, 8), "pulg.", "Horizontal")
+        AlAbrir(Of FrListaEtiquetas)(Sub(f)
+                                         f.ListViewEtiquetas.Items.Cast(Of ListViewItem).First(Function(i) i.Text = Numero).Selected = True
+                                         AlAbrir(Of FrNvoEtiq)(Sub(n) n.OK_Button.PerformClick())
+                                         f.Button1.PerformClick()
+                                         f.Cancel_Button.PerformClick()
+                                     End Sub)
+        Forma.ToolStripAbrir.PerformClick()
+        Dim Fila = Listar(Forma).First(Function(i) i.Text = Numero)
+        Assert.Equal({"pulg.", "Horizontal"}, {Fila.SubItems(4).Text, Fila.SubItems(5).Text})
+    End Sub
+
+    ''' <summary>Un campo agregado después de borrar otro del medio tiene su propia PARTIDA: editarlo
+    ''' cambia solo ese campo.</summary>
+    <Fact>
+    Public Sub Un_campo_agregado_tras_borrar_otro_tiene_su_propia_partida()
+        Dim Forma = AbrirEditor()
+        AbrirFormato(Forma, NuevoFormato(Forma, "PARTIDAS " & Guid.NewGuid().ToString("N").Substring(0, 8)))
+        For Each Opcion In {Forma.TextoToolStripMenuItem, Forma.LineaToolStripMenuItem, Forma.RecuadroToolStripMenuItem}
+            Opcion.PerformClick()
+        Next
+        Forma.ListViewCampos.Items(1).Selected = True
+        Contestar(DialogResult.Yes)
+        Forma.EliminarToolStripMenuItem.PerformClick()
+        Forma.TextoToolStripMenuItem.PerformClick()
+        Forma.ListViewCampos.Items(2).Selected = True
+        Forma.TxtMostrarTexto.Text = "NUEVO"
+        Forma.Button1.PerformClick()
+        Assert.Equal({"SIN USO", "{RECUADRO}", "NUEVO"}, Textos(Forma))
     End Sub
 
     ''' <summary>E7: la vista previa dibuja texto, línea, recuadro, cada código de barras y el logo.</summary>

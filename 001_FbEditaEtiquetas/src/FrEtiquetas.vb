@@ -41,7 +41,12 @@ Public Class FrEtiquetas
 
     Private Sub Nuevo_Formato(sender As Object, e As EventArgs) Handles ToolStripNuevo.Click, NuevoToolStripMenuItem.Click
         Dim formdialog As New FrNvoEtiq
+        ' FrNvoEtiq updates the row in IdEtiqueta when it is set, so the open format is set aside
+        ' for the dialog: Nuevo always adds a row, and the open format stays open.
+        Dim Abierta As String = IdEtiqueta
+        IdEtiqueta = vbNullString
         formdialog.ShowDialog()
+        IdEtiqueta = Abierta
     End Sub
 
     Private Sub Abrir_Formato(sender As Object, e As EventArgs) Handles ToolStripAbrir.Click, AbrirToolStripMenuItem.Click
@@ -129,9 +134,9 @@ Public Class FrEtiquetas
             FbComando.Parameters.Clear()
             FbComando.CommandText = "INSERT INTO FTOETIQUETA(ETIQUETA,TEXTO,PARTIDA) VALUES(@ETIQUETA,'SIN USO',@PARTIDA)"
             FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
-            ' PARTIDA is the next number after the listed fields: with 4 fields the new one gets
-            ' "5".
-            FbComando.Parameters.AddWithValue("@PARTIDA", CStr(ListViewCampos.Items.Count + 1))
+            ' PARTIDA is the next number after the last listed field's, so it stays unique after a
+            ' delete: fields 1, 2 and 4 give "5".
+            FbComando.Parameters.AddWithValue("@PARTIDA", Siguiente_Partida())
             FbDatos.InsertCommand = FbComando
             FbComando.ExecuteNonQuery()
             FbComando.Parameters.Clear()
@@ -140,6 +145,14 @@ Public Class FrEtiquetas
             MessageBox.Show(ex.Message, "Error al agregar campo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The list is in PARTIDA order, so its last item holds the highest PARTIDA of the format.
+    ''' </summary>
+    Private Function Siguiente_Partida() As String
+        If ListViewCampos.Items.Count = 0 Then Return "1"
+        Return CStr(Val(ListViewCampos.Items(ListViewCampos.Items.Count - 1).Text) + 1)
+    End Function
 
     Private Sub ToolStripSplitAgregar_ButtonClick(sender As Object, e As EventArgs) Handles ToolStripSplitAgregar.ButtonClick
 
@@ -185,7 +198,7 @@ Public Class FrEtiquetas
         ' after the colon.
         FbComando.CommandText = "INSERT INTO FTOETIQUETA(ETIQUETA,TEXTO,PARTIDA,LARGO,ALTO) VALUES(@ETIQUETA,'{IMG:}',@PARTIDA,100,100)"
         FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
-        FbComando.Parameters.AddWithValue("@PARTIDA", CStr(ListViewCampos.Items.Count + 1))
+        FbComando.Parameters.AddWithValue("@PARTIDA", Siguiente_Partida())
         FbDatos.InsertCommand = FbComando
         FbComando.ExecuteNonQuery()
         FbComando.Parameters.Clear()
@@ -197,7 +210,7 @@ Public Class FrEtiquetas
         ' A new barcode field points at pattern 1 with a 100 by 50 box.
         FbComando.CommandText = "INSERT INTO FTOETIQUETA(ETIQUETA,TEXTO,PARTIDA,LARGO,ALTO) VALUES(@ETIQUETA,'{CODBARRAS1}',@PARTIDA,100,50)"
         FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
-        FbComando.Parameters.AddWithValue("@PARTIDA", CStr(ListViewCampos.Items.Count + 1))
+        FbComando.Parameters.AddWithValue("@PARTIDA", Siguiente_Partida())
         FbDatos.InsertCommand = FbComando
         FbComando.ExecuteNonQuery()
         FbComando.Parameters.Clear()
@@ -209,7 +222,7 @@ Public Class FrEtiquetas
         ' Lines and boxes start at zero width and height, so they draw as a point until edited.
         FbComando.CommandText = "INSERT INTO FTOETIQUETA(ETIQUETA,TEXTO,PARTIDA,LARGO,ALTO) VALUES(@ETIQUETA,'{LINEA}',@PARTIDA,0,0)"
         FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
-        FbComando.Parameters.AddWithValue("@PARTIDA", CStr(ListViewCampos.Items.Count + 1))
+        FbComando.Parameters.AddWithValue("@PARTIDA", Siguiente_Partida())
         FbDatos.InsertCommand = FbComando
         FbComando.ExecuteNonQuery()
         FbComando.Parameters.Clear()
@@ -220,7 +233,7 @@ Public Class FrEtiquetas
         FbComando.Parameters.Clear()
         FbComando.CommandText = "INSERT INTO FTOETIQUETA(ETIQUETA,TEXTO,PARTIDA,LARGO,ALTO) VALUES(@ETIQUETA,'{RECUADRO}',@PARTIDA,0,0)"
         FbComando.Parameters.AddWithValue("@ETIQUETA", IdEtiqueta)
-        FbComando.Parameters.AddWithValue("@PARTIDA", CStr(ListViewCampos.Items.Count + 1))
+        FbComando.Parameters.AddWithValue("@PARTIDA", Siguiente_Partida())
         FbDatos.InsertCommand = FbComando
         FbComando.ExecuteNonQuery()
         FbComando.Parameters.Clear()

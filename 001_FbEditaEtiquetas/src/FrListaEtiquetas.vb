@@ -27,16 +27,15 @@ Public Class FrListaEtiquetas
             If SYSDBA.Tables("Etiquetas").Rows.Count > 0 Then
                 For t As Integer = 0 To SYSDBA.Tables("Etiquetas").Rows.Count - 1
                     Dim item As New ListViewItem
-                    ' Columns are read by position from SELECT *, so the table's first four
-                    ' columns must be number, description, width and height.
+                    ' Columns are read by position from SELECT *, so the table's first six
+                    ' columns must be number, description, width, height, units and orientation.
                     item.Text = SYSDBA.Tables("Etiquetas").Rows(t).Item(0).ToString
                     item.SubItems.Add(SYSDBA.Tables("Etiquetas").Rows(t).Item(1).ToString)
                     item.SubItems.Add(SYSDBA.Tables("Etiquetas").Rows(t).Item(2).ToString)
                     item.SubItems.Add(SYSDBA.Tables("Etiquetas").Rows(t).Item(3).ToString)
-                    ' Units and orientation are fixed text, not read from the row, so every
-                    ' selection sets "mm" and "Vertical".
-                    item.SubItems.Add("mm")
-                    item.SubItems.Add("Vertical")
+                    ' Units and orientation are the row's own, so Editar saves them back unchanged.
+                    item.SubItems.Add(SYSDBA.Tables("Etiquetas").Rows(t).Item(4).ToString)
+                    item.SubItems.Add(SYSDBA.Tables("Etiquetas").Rows(t).Item(5).ToString)
                     Me.ListViewEtiquetas.Items.Add(item)
                 Next t
 
