@@ -195,13 +195,18 @@ Public Class Configuracion
             Dim Forma As New FrMain
             Forma.Show()
             UsarSQL = True : UsarMySQL = False
-            Dim Texto As String = Nothing
+            Dim Texto As String = Nothing, Cerrada As Boolean
+            ' Como en MySQL, la ventana se cierra sola al terminar; si no, la prueba la cierra y falla.
             AlAbrir(Of FrMensajes)(Sub(f)
                                        Esperar(Function() f.RTBDisplay.Text.Contains("Proceso finalizado"), 20)
                                        Texto = f.RTBDisplay.Text
-                                       f.Close()
+                                       Dim Sola As Boolean
+                                       AddHandler f.FormClosing, Sub() Sola = True
+                                       Cerrada = Esperar(Function() Sola, 10)
+                                       If Not Cerrada Then f.Close()
                                    End Sub)
             Forma.ImportarDatosToolStripMenuItem.PerformClick()
+            Assert.True(Cerrada)
             Assert.Contains("Código:0301-FILETE DE RES", Texto)
             Assert.Empty(Mensajes)
             Estacion.Arrancar()

@@ -197,6 +197,26 @@ Public Class Estacion
         Assert.Equal(Antes + 2, Consultar("SELECT CAJA FROM CAJAS WHERE IDPROD='104' AND LOTE='" & Format(Today, "ddMMyy") & "' ORDER BY IDCAJA DESC ROWS 1"))
     End Sub
 
+    ''' <summary>M6: cada ACEPTAR en la misma ventana manda su propia etiqueta a la impresora, con su
+    ''' número de caja.</summary>
+    <Fact>
+    Public Sub M6_Cada_Aceptar_imprime_su_etiqueta()
+        Dim Forma = AbrirEstacion()
+        Forma.TxtNumPlu.Text = "102"
+        Invocar(Forma.TxtNumPlu, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        For Each Neto In {"3.00", "4.00"}
+            Dim PdfAntes = Impresos()
+            Forma.TxtPesoNeto.Text = Neto
+            Forma.cmdAceptar.PerformClick()
+            Assert.True(Esperar(Function() Impresos().Length > PdfAntes.Length, 30), "sin PDF de la caja " & NumCaja)
+            Dim Pdf = Impresos().Except(PdfAntes).Single()
+            Esperar(Function() TextoPdf(Pdf).Contains("NETO: " & Neto), 10)
+            Assert.Contains("CAJA: " & NumCaja & vbLf, TextoPdf(Pdf))
+            Assert.Contains("NETO: " & Neto, TextoPdf(Pdf))
+        Next
+        Assert.Empty(Mensajes)
+    End Sub
+
     ''' <summary>M7 y M8: el peso llega por el puerto de la báscula; con impresión automática, un
     ''' peso nuevo guarda e imprime una caja.</summary>
     <Fact>

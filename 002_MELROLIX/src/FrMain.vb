@@ -328,6 +328,9 @@ Public Class FrMain
             PrintDocument1.PrinterSettings.PrinterName = Impresora
             PrintPreviewControl1.Document = PrintDocument1
             PrintPreviewControl1.InvalidatePreview()
+            ' Mono's preview leaves its own print controller on the document after drawing, so each
+            ' label gets the standard one back and goes to the printer; the preview sets its own again.
+            PrintDocument1.PrintController = New System.Drawing.Printing.StandardPrintController
             PrintDocument1.Print()
         Else
             MessageBox.Show("SE REQUIERE IDENTIFICAR EL PRODUCTO, VUELVA A INTENTARLO", "Imprimir", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -83,6 +83,7 @@ Public Class FrMensajes
         FbComando.Parameters.Clear()
         RTBDisplay.AppendText(vbCrLf & vbCrLf)
         RTBDisplay.AppendText("Proceso finalizado con exito..." & vbCrLf)
+        TimerCerrar.Enabled = True
       End If
     End If
   End Sub
