@@ -156,6 +156,19 @@ Public Class Editor
     Public Sub E2_E3_Nuevo_formato_se_lista_se_edita_y_se_abre()
         Dim Forma = AbrirEditor()
         Dim Nombre = "PRUEBA " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        ' Un ancho que no es número no se guarda: se avisa y el diálogo sigue abierto.
+        Dim Abierto As Boolean
+        AlAbrir(Of FrNvoEtiq)(Sub(f)
+                                  f.TxtDescripcion.Text = Nombre : f.TxtAncho.Text = "cien" : f.TxtLargo.Text = "80"
+                                  f.OK_Button.PerformClick()
+                                  Abierto = f.Visible
+                                  f.Cancel_Button.PerformClick()
+                              End Sub)
+        Forma.ToolStripNuevo.PerformClick()
+        Assert.True(Abierto)
+        Assert.Single(Mensajes)
+        Mensajes.Clear()
+        Assert.DoesNotContain(Nombre, Listar(Forma).Select(Function(i) i.SubItems(1).Text))
         Dim Numero = NuevoFormato(Forma, Nombre)
         Assert.Equal("PDF", Impresora)
         AlAbrir(Of FrListaEtiquetas)(Sub(f)
@@ -314,7 +327,7 @@ Public Class Editor
         Assert.Equal("01|101|0002000|" & Format(Today, "ddMMyy") & "|99999", Forma.RefCodBarras("8"))
     End Sub
 
-    ''' <summary>Un logo que no está en LOGOS avisa una vez y no se dibuja.</summary>
+    ''' <summary>Un logo que no está en LOGOS avisa una vez y no se dibuja; los campos que le siguen sí.</summary>
     <Fact>
     Public Sub Vista_previa_de_un_logo_que_no_existe_avisa()
         Dim Forma = AbrirEditor()
@@ -323,7 +336,9 @@ Public Class Editor
         Forma.ListViewCampos.Items(0).Selected = True
         Forma.TxtMostrarTexto.Text = "{IMG:NO EXISTE}"
         Forma.Button1.PerformClick()
-        Dibujar(Forma)
+        Forma.TextoToolStripMenuItem.PerformClick()
+        Dim Pagina = Dibujar(Forma)
         Assert.Single(Mensajes)
+        Assert.True(Oscuros(Pagina, 0, 0, 60, 15) > 5, "SIN USO")
     End Sub
 End Class

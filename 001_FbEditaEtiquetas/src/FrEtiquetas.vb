@@ -46,6 +46,7 @@ Public Class FrEtiquetas
         Dim Abierta As String = IdEtiqueta
         IdEtiqueta = vbNullString
         formdialog.ShowDialog()
+        formdialog.Dispose()
         IdEtiqueta = Abierta
     End Sub
 
@@ -394,8 +395,9 @@ Public Class FrEtiquetas
                                     ' LARGO by ALTO, so the QR code is drawn at that size. Its own
                                     ' Try lets one failed QR code report an error while the
                                     ' remaining fields still draw.
-                                    Dim qrBojo As Bitmap = New Bitmap(GENERADOR.Write(CodBarras1), LgoW, LgoH)
-                                    e.Graphics.DrawImage(qrBojo, Xpos, Ypos)
+                                    Using qrOrigen As Bitmap = GENERADOR.Write(CodBarras1), qrBojo As Bitmap = New Bitmap(qrOrigen, LgoW, LgoH)
+                                        e.Graphics.DrawImage(qrBojo, Xpos, Ypos)
+                                    End Using
                                 Catch ex1 As Exception
                                     MsgBox(ex1.Message)
                                 End Try
@@ -421,9 +423,15 @@ Public Class FrEtiquetas
                         FbComando.Parameters.AddWithValue("@DESCRIPCION", Trim(Tmp2))
                         Dim LogoBDD As Image = ObtenerBitmapdeBDD(StrSql)
                         FbComando.Parameters.Clear()
-                        Logo1 = New Bitmap(LogoBDD)
-                        'CARGA LA IMAGEN
-                        e.Graphics.DrawImage(Logo1, Xpos, Ypos, LgoW, LgoH)
+                        ' A logo that can't be read has been reported and is skipped, so the
+                        ' remaining fields still draw.
+                        If LogoBDD IsNot Nothing Then
+                            Logo1 = New Bitmap(LogoBDD)
+                            'CARGA LA IMAGEN
+                            e.Graphics.DrawImage(Logo1, Xpos, Ypos, LgoW, LgoH)
+                            Logo1.Dispose()
+                            LogoBDD.Dispose()
+                        End If
                     End If
 
                 End If
@@ -565,14 +573,16 @@ Public Class FrEtiquetas
     Private Function ObtenerBitmapdeBDD(ByVal StrCadena As String) As Image
         Try
             FbComando.CommandText = StrCadena
-            ' Any failure, including no matching logo, leaves the function result as Nothing.
+            ' Any failure, including no matching logo, is shown and leaves the function result as
+            ' Nothing.
             Dim Bytes() As Byte = DirectCast(FbComando.ExecuteScalar(), Byte())
             Dim Ms As New MemoryStream(Bytes)
             ' The MemoryStream is left open because an Image made by FromStream needs its stream
             ' for as long as the image lives.
             Dim IMagen As Image = Image.FromStream(Ms)
             ObtenerBitmapdeBDD = IMagen
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Cargar imagen", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Function
     Private Sub Cargar_Productos()

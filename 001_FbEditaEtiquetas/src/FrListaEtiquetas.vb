@@ -70,6 +70,7 @@ Public Class FrListaEtiquetas
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim FRNEW As New FrNvoEtiq
         FRNEW.ShowDialog()
+        FRNEW.Dispose()
         ' Reloads whatever the editor's result, so edits show at once.
         Cargar_Etiquetas()
     End Sub

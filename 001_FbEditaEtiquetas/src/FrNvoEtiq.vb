@@ -11,7 +11,7 @@ Public Class FrNvoEtiq
                 FbComando.CommandText = "UPDATE ETIQUETAS SET DESCRIPCION=@DESCRIPCION,ANCHO=@ANCHO,LARGO=@LARGO,UNIDADES=@UNIDADES,ORIENTACION=@ORIENTACION WHERE ID=@ID"
                 FbComando.Parameters.AddWithValue("@DESCRIPCION", TxtDescripcion.Text)
                 ' Width and length go in as text, so any conversion is left to the provider;
-                ' non-numeric input fails and only shows the message.
+                ' non-numeric input fails, shows the message and keeps the dialog open.
                 FbComando.Parameters.AddWithValue("@ANCHO", TxtAncho.Text)
                 FbComando.Parameters.AddWithValue("@LARGO", TxtLargo.Text)
                 FbComando.Parameters.AddWithValue("@UNIDADES", CBUnidades.Text)
@@ -21,6 +21,7 @@ Public Class FrNvoEtiq
                 FbComando.ExecuteNonQuery()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error al actializar etiqueta", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             Finally
                 FbComando.Parameters.Clear()
             End Try
@@ -39,12 +40,13 @@ Public Class FrNvoEtiq
                 FbComando.ExecuteNonQuery()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error al guardar etiqueta", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             Finally
                 FbComando.Parameters.Clear()
             End Try
         End If
 
-        ' This runs even when the save above failed, because errors are only shown.
+        ' A failed save shows its error and leaves the dialog open, so only a saved format gets here.
         Impresora = CBImpresoras.Text
         My.Settings.Save()
 

@@ -26,6 +26,7 @@ Partial Public NotInheritable Class FrSplash
         With e.Graphics
             .FillRectangle(brush, 0, 0, Me.Width, Me.Height)
         End With
+        brush.Dispose()
     End Sub
 
 End Class

@@ -4,8 +4,8 @@ Partial Module Startup
         Dim StrLetra, StrCodigo As String
         Dim StrResultado As String = Nothing
         For I As Integer = 0 To Text.Length - 1
-            'convierte la letra a su equivalente ascii
-            StrCodigo = Asc(Text.Substring(I, 1)).ToString("x")
+            'convierte la letra a su equivalente ascii, siempre con dos cifras
+            StrCodigo = Asc(Text.Substring(I, 1)).ToString("x2")
             'mayusculiza el codigo ascii convertido
             StrLetra = StrCodigo.ToUpper
             StrResultado += StrLetra
