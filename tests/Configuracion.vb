@@ -60,8 +60,8 @@ Public Class Configuracion
         Invocar(Control, "OnLostFocus", EventArgs.Empty)
     End Sub
 
-    Private Shared Function Imagen(Archivo As String, Color As Color) As String
-        Using Dibujo As New Bitmap(40, 20)
+    Private Shared Function Imagen(Archivo As String, Color As Color, Optional Ancho As Integer = 40) As String
+        Using Dibujo As New Bitmap(Ancho, 20)
             Graphics.FromImage(Dibujo).Clear(Color)
             Dibujo.Save(Archivo, Imaging.ImageFormat.Png)
         End Using
@@ -79,6 +79,17 @@ Public Class Configuracion
             Configurar(Forma, Sub(f)
                                   Mostrado.AddRange({f.TxtSucursal.Text, f.CBPtoBascula.Text, f.CBImpresora.Text, f.NumDigPeso.Text, f.CBFtoEtiqueta.Text, f.ComboBox1.Text, f.TxtQryTaras.Text})
                                   Mostrado.Add(f.ListViewDatos.Items(0).SubItems(1).Text)
+                                  ' Editar el primer patrón lo cambia en su lugar; se deja como estaba.
+                                  Dim Filas = f.ListViewDatos.Items.Count
+                                  f.TabControl1.SelectedTab = f.TabPage3
+                                  f.ListViewDatos.Items(0).Selected = True
+                                  Dim Patron = f.TxtRefCodBarras.Text
+                                  f.TxtRefCodBarras.Text = "9{PLU}"
+                                  f.cmdGuardar.PerformClick()
+                                  Mostrado.Add(f.ListViewDatos.Items(0).SubItems(2).Text & " " & (f.ListViewDatos.Items.Count - Filas))
+                                  f.ListViewDatos.Items(0).Selected = True
+                                  f.TxtRefCodBarras.Text = Patron
+                                  f.cmdGuardar.PerformClick()
                                   Cambiar(f.CBImpresora, "OTRA")
                                   Cambiar(f.CBPtoBascula, "/tmp/ttyOTRA")
                                   Cambiar(f.NumDigPiezas, "5")
@@ -86,7 +97,8 @@ Public Class Configuracion
                                   Invocar(f.CBFtoEtiqueta, "OnLostFocus", EventArgs.Empty)
                                   f.ChkUsarPlataforma.Checked = False
                               End Sub)
-            Assert.Equal({"01", "/tmp/ttyBASCULA", "PDF", "7", "CAJA 100 X 80", "LOGO", "SELECT IDTARA, PESO, DESCRIPCION FROM TARAS ORDER BY IDTARA", "EAN13"}, Mostrado)
+            Assert.Equal({"01", "/tmp/ttyBASCULA", "PDF", "7", "CAJA 100 X 80", "LOGO", "SELECT IDTARA, PESO, DESCRIPCION FROM TARAS ORDER BY IDTARA", "EAN13", "9{PLU} 0"}, Mostrado)
+            Assert.Equal("2{PLU}0{NETO}", ds.Tables(1).Rows(0)(2))
             Assert.Empty(Mensajes)
             Forma.Close()
 
@@ -106,7 +118,7 @@ Public Class Configuracion
     Public Sub M11_Logos_se_agregan_reemplazan_y_borran()
         Dim Nombre = "logo" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".png"
         Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "logos_" & Nombre)).FullName
-        Dim Rojo = Imagen(IO.Path.Combine(Carpeta, Nombre), Drawing.Color.Red)
+        Dim Rojo = Imagen(IO.Path.Combine(Carpeta, Nombre), Drawing.Color.Red, 400)
         Dim Verde = Imagen(IO.Path.Combine(Carpeta, "verde.png"), Drawing.Color.Green)
         Dim Forma As New FrMain
         Forma.Show()
@@ -128,6 +140,8 @@ Public Class Configuracion
         Config.Close()
         Estacion.Arrancar()
         Assert.NotNull(Estacion.Consultar("SELECT IDLOGO FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
+        ' La imagen más chica se guarda sin los bytes de la anterior.
+        Assert.Equal(IO.File.ReadAllBytes(Verde), Estacion.Consultar("SELECT IMAGEN FROM LOGOS WHERE DESCRIPCION='" & Nombre & "'"))
 
         Config = New FrConfig
         Config.Show()
@@ -168,6 +182,35 @@ Public Class Configuracion
         Finally
             Reponer("PRODUCTOS", Productos)
             Reponer("TARA", Taras)
+        End Try
+    End Sub
+
+    ''' <summary>M12: si el servidor de origen no responde, la importación se detiene, la ventana se
+    ''' cierra sola y los productos siguen ahí.</summary>
+    <Fact>
+    Public Sub M12_Sin_servidor_de_origen_no_se_borran_los_productos()
+        Dim Productos = Tabla("SELECT * FROM PRODUCTOS")
+        Try
+            Dim Forma As New FrMain
+            Forma.Show()
+            For Each ConSql In {True, False}
+                UsarSQL = ConSql : UsarMySQL = Not ConSql
+                IServidor = If(ConSql, "localhost,1", "localhost") : PtoComm = "1"
+                Dim Cerrada As Boolean
+                AlAbrir(Of FrMensajes)(Sub(f)
+                                           Dim Sola As Boolean
+                                           AddHandler f.FormClosing, Sub() Sola = True
+                                           Cerrada = Esperar(Function() Sola, 30)
+                                           If Not Cerrada Then f.Close()
+                                       End Sub)
+                Forma.ImportarDatosToolStripMenuItem.PerformClick()
+                Assert.True(Cerrada)
+                FbTran.CommitRetaining()
+                Assert.Equal(Productos.Rows.Count, CInt(Estacion.Consultar("SELECT COUNT(*) FROM PRODUCTOS")))
+            Next
+        Finally
+            Reponer("PRODUCTOS", Productos)
+            Cargar_Parametros()
         End Try
     End Sub
 

@@ -198,12 +198,26 @@ Public Class Estacion
     End Sub
 
     ''' <summary>M6: cada ACEPTAR en la misma ventana manda su propia etiqueta a la impresora, con su
-    ''' número de caja.</summary>
+    ''' número de caja, aunque el logo del formato no esté en LOGOS. Sin producto, o si la caja no se
+    ''' guarda, no hay caja ni etiqueta.</summary>
     <Fact>
     Public Sub M6_Cada_Aceptar_imprime_su_etiqueta()
         Dim Forma = AbrirEstacion()
+        Dim Antes = Cajas(), PdfInicio = Impresos()
+        Forma.cmdAceptar.PerformClick()
+        Assert.Equal(Antes, Cajas())
+        Assert.Equal({"SE REQUIERE IDENTIFICAR EL PRODUCTO, VUELVA A INTENTARLO"}, Mensajes)
         Forma.TxtNumPlu.Text = "102"
         Invocar(Forma.TxtNumPlu, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        ' Un lote más largo que la columna LOTE: la base no guarda la caja.
+        Forma.TxtNumLote.Text = "LOTE ESPECIAL DE DICIEMBRE"
+        Forma.cmdAceptar.PerformClick()
+        Assert.Equal(2, Mensajes.Count)
+        Mensajes.Clear()
+        Forma.TxtNumLote.Text = Format(Today, "ddMMyy")
+        For Each Fila As DataRow In Forma.SYSDBA.Tables("FtoEtiqueta").Rows
+            If Fila(3).ToString = "{IMG:LOGO}" Then Fila(3) = "{IMG:NO EXISTE}"
+        Next
         For Each Neto In {"3.00", "4.00"}
             Dim PdfAntes = Impresos()
             Forma.TxtPesoNeto.Text = Neto
@@ -215,6 +229,9 @@ Public Class Estacion
             Assert.Contains("NETO: " & Neto, TextoPdf(Pdf))
         Next
         Assert.Empty(Mensajes)
+        Assert.Equal(Antes + 2, NumCaja)
+        Esperar(Function() False, 2)
+        Assert.Equal(2, Impresos().Except(PdfInicio).Count())
     End Sub
 
     ''' <summary>M7 y M8: el peso llega por el puerto de la báscula; con impresión automática, un
@@ -242,6 +259,16 @@ Public Class Estacion
             Assert.Equal(Antes + 1, Cajas())
             Assert.Equal("7.60", Consultar("SELECT PESONETO FROM CAJAS WHERE CAJA=" & Antes + 1 & " AND LOTE='" & Format(Today, "ddMMyy") & "'"))
             Assert.Equal("0.00", Forma.TxtPesoBascula.Text)
+            ' La caja sigue en la báscula, que vuelve a mandar su peso: no es otra caja.
+            Bascula.StandardInput.WriteLine("8.4") : Bascula.StandardInput.Flush()
+            Assert.True(Esperar(Function() Forma.TxtPesoBascula.Text = "   8.40"))
+            Esperar(Function() False, 2)
+            Assert.Equal(Antes + 1, Cajas())
+            ' Vacía la báscula, otra caja del mismo peso sí se guarda.
+            Bascula.StandardInput.WriteLine("0") : Bascula.StandardInput.Flush()
+            Assert.True(Esperar(Function() Forma.TxtPesoBascula.Text = "   0.00"))
+            Bascula.StandardInput.WriteLine("8.4") : Bascula.StandardInput.Flush()
+            Assert.True(Esperar(Function() Cajas() = Antes + 2, 20))
             Forma.mnuOpciones_Báscula.PerformClick()
             Assert.Equal("Desconectado", Forma.ToolStripStatusLabel4.Text)
             Assert.Empty(Mensajes)

@@ -3,7 +3,7 @@ Imports FirebirdSql.Data.FirebirdClient
 Imports System.IO
 
 Public Class FrConfig
-    Dim Item As Short
+    Dim Item As Short = -1
     Dim ItemLogo As Short
     Dim Imagen As Bitmap
     Dim ms As New MemoryStream   'Almacenamiento en memoria
@@ -196,16 +196,18 @@ Public Class FrConfig
     End Sub
     Private Sub cmdGuardar_Click(sender As Object, e As EventArgs) Handles cmdGuardar.Click
         Try
-            ' An Item of 0 adds a new row to ds.Tables(0). Any other value overwrites that row,
-            ' and the type is stored in upper case.
-            If Item = 0 Then
-                ds.Tables(0).Rows.Add(UCase(CBTipo.Text), TxtRefCodBarras.Text)
+            ' An Item of -1 (no row picked) adds a new row to the patterns in ds.Tables(1). Any
+            ' other value overwrites that row and goes back to -1, and the type is stored in upper
+            ' case.
+            If Item = -1 Then
+                ds.Tables(1).Rows.Add(Nothing, UCase(CBTipo.Text), TxtRefCodBarras.Text)
                 Mostrar_Codigos()
                 CBTipo.Text = Nothing
                 TxtRefCodBarras.Text = Nothing
             Else
-                ds.Tables(0).Rows(Item).Item(0) = UCase(CBTipo.Text)
-                ds.Tables(0).Rows(Item).Item(1) = TxtRefCodBarras.Text
+                ds.Tables(1).Rows(Item).Item(1) = UCase(CBTipo.Text)
+                ds.Tables(1).Rows(Item).Item(2) = TxtRefCodBarras.Text
+                Item = -1
                 Mostrar_Codigos()
                 CBTipo.Text = Nothing
                 TxtRefCodBarras.Text = Nothing
@@ -252,7 +254,8 @@ Public Class FrConfig
             ' directly.
             ms.SetLength(imageStream.Length)
             imageStream.Read(ms.GetBuffer, 0, CInt(imageStream.Length))
-            Dim byteimagen As Byte() = ms.GetBuffer
+            ' ToArray takes only the file's bytes; the buffer may be longer from a larger image.
+            Dim byteimagen As Byte() = ms.ToArray
             ms.Flush()
             imageStream.Close()
             Try

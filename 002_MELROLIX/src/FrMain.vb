@@ -8,6 +8,7 @@ Public Class FrMain
     Dim Orientacion As StringFormat
     Dim NumCodBar As Integer
     Dim PesoTotal As Single
+    Dim PesoImpreso As String
     Dim Nw(8) As String
 
 #Region "Mnu Principal"
@@ -136,8 +137,8 @@ Public Class FrMain
                     ' {TEXTO2} is always blanked.
                     ImpCadena = ImpCadena.Replace("{TEXTO2}", "")
                     ImpCadena = ImpCadena.Replace("{DESCRIPCION}", TxtDescripcion.Text)
-                    ' {LOTE} prints today's date as ddMMyy, not the contents of TxtNumLote.
-                    ImpCadena = ImpCadena.Replace("{LOTE}", Format(Today, "ddMMyy"))
+                    ' {LOTE} prints the lot the box is saved under.
+                    ImpCadena = ImpCadena.Replace("{LOTE}", TxtNumLote.Text)
                     ImpCadena = ImpCadena.Replace("{FECHA}", Today)
                     ImpCadena = ImpCadena.Replace("{EMPACADO}", TxtFechaEmpacado.Text)
                     ImpCadena = ImpCadena.Replace("{CADUCIDAD}", TxtFechaCaducidad.Text)
@@ -194,13 +195,15 @@ Public Class FrMain
                                 Try
                                     ' The QR image is scaled to LgoW x LgoH when copied, then
                                     ' drawn at that size.
-                                    Dim imgQR As New Bitmap(GENERADOR.Write(CodBarras1), LgoW, LgoH)
-                                    e.Graphics.DrawImage(imgQR, XPos, YPos)
+                                    Using imgOrigen As Bitmap = GENERADOR.Write(CodBarras1), imgQR As New Bitmap(imgOrigen, LgoW, LgoH)
+                                        e.Graphics.DrawImage(imgQR, XPos, YPos)
+                                    End Using
 
                                 Catch ex As Exception
                                     MsgBox(ex.Message)
                                 End Try
                         End Select
+                        If bm IsNot Nothing Then bm.Dispose()
                     Else
                         e.Graphics.DrawString(ImpCadena, printFont, Brushes.Black, XPos, YPos, Orientacion)
                     End If
@@ -212,14 +215,20 @@ Public Class FrMain
                     Tmp2 = Mid(ImpCadena, 6, 25)
                     Tmp2 = Tmp2.Replace("}", " ")
                     If Tmp1 = "{IMG:" Then
-                        Logo1 = New Bitmap(ObtenerBitmapdeBDD("SELECT IMAGEN FROM LOGOS WHERE DESCRIPCION='" & Replace(Trim(Tmp2), "'", "''") & "'"))
-                        e.Graphics.DrawImage(Logo1, XPos, YPos, LgoW, LgoH)
+                        Dim LogoBDD As Image = ObtenerBitmapdeBDD("SELECT IMAGEN FROM LOGOS WHERE DESCRIPCION='" & Replace(Trim(Tmp2), "'", "''") & "'")
+                        ' A missing or unreadable logo is left out, and the rows after it still print.
+                        If LogoBDD IsNot Nothing Then
+                            Logo1 = New Bitmap(LogoBDD)
+                            e.Graphics.DrawImage(Logo1, XPos, YPos, LgoW, LgoH)
+                            Logo1.Dispose()
+                            LogoBDD.Dispose()
+                        End If
                     End If
                 End If
             Next
         Catch ex As Exception
-            ' The catch wraps the whole loop, so one failing row (bad font, unreadable date,
-            ' missing logo) leaves every row after it unprinted.
+            ' The catch wraps the whole loop, so one failing row (bad font, unreadable date)
+            ' leaves every row after it unprinted.
             MessageBox.Show(ex.Message, "Error al imprimir etiqueta", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -234,8 +243,8 @@ Public Class FrMain
         RefCodBarras = RefCodBarras.Replace("{BASCULA}", NumBascula)
         RefCodBarras = RefCodBarras.Replace("{CAJA}", FormatoNumeros(NumCaja, DigCaja))
         RefCodBarras = RefCodBarras.Replace("{NUMCAJA}", FormatoNumeros(NumCaja, DigCaja))
-        RefCodBarras = RefCodBarras.Replace("{NUMLOTE}", Format(Today, "ddMMyy"))
-        RefCodBarras = RefCodBarras.Replace("{LOTE}", Format(Today, "ddMMyy"))
+        RefCodBarras = RefCodBarras.Replace("{NUMLOTE}", TxtNumLote.Text)
+        RefCodBarras = RefCodBarras.Replace("{LOTE}", TxtNumLote.Text)
         RefCodBarras = RefCodBarras.Replace("{FECHA}", Format(Today, "ddMMyy"))
         ' CDate parses the masked date text with the current culture. A date it cannot read raises
         ' and ends the label through the PrintPage catch.
@@ -268,8 +277,9 @@ Public Class FrMain
 #Region "Evento Boton Aceptar // Confirma datos para impresión de etiqueta"
 
     Private Sub cmdAceptar_Click(sender As Object, e As EventArgs) Handles cmdAceptar.Click
-        ' Saving first sets NumCaja, which the label text and the barcodes print.
-        Guardar_Partida()
+        ' Saving first sets NumCaja, which the label text and the barcodes print. A box that was not
+        ' saved gets no label.
+        If Guardar_Partida() = False Then Exit Sub
         ' Reconnects after Guardar_Partida closed the connection. Printing needs it for the logo
         ' queries, and Cargar_Produccion needs it for the refreshed count.
         Iniciar_Programa()
@@ -283,7 +293,12 @@ Public Class FrMain
         TxtPesoBascula.Text = "0.00"
     End Sub
 
-    Private Sub Guardar_Partida()
+    Private Function Guardar_Partida() As Boolean
+        ' No box is saved until the product is identified.
+        If TxtDescripcion.Text = Nothing Or TxtNumPlu.Text = Nothing Then
+            MessageBox.Show("SE REQUIERE IDENTIFICAR EL PRODUCTO, VUELVA A INTENTARLO", "Guardar partida", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return False
+        End If
         Dim ArchivoLector As Integer = FreeFile()
         ' The box number is the count of rows already loaded for the lot plus one, e.g. 14 stored
         ' boxes give box 15. Produccion must hold the current lot when this runs.
@@ -316,11 +331,16 @@ Public Class FrMain
             ' until Iniciar_Programa reopens it.
             FbTran.Commit()
             Desconectar_Firebird()
+            Return True
         Catch ex As Exception
             FbComando.Parameters.Clear()
+            ' Closing the connection rolls the box back; Iniciar_Programa opens a new one.
+            Desconectar_Firebird()
+            Iniciar_Programa()
             MessageBox.Show(ex.Message, "Guardar partida", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub Imprimir_Etiqueta()
         'Imprimir_Etiqueta
@@ -433,10 +453,12 @@ Public Class FrMain
         'Este evento de timer es para iniciar todo el proceso de impresión automática
         TimerEspera.Enabled = False
         ' Runs only when the reading is above 0.5 and has changed since the last box. The zero
-        ' written by TimerBorra also sets BlnCambio, but it fails the weight test.
+        ' written by TimerBorra also sets BlnCambio, but it fails the weight test. A reading of
+        ' an empty scale forgets the printed box, so the next box prints even at the same weight.
+        If Val(TxtPesoBascula.Text) <= 0.5 And BlnCambio = True Then PesoImpreso = Nothing
         If Val(TxtPesoBascula.Text) > 0.5 And BlnCambio = True Then 'Suficiente para que inicie el proceso
             TimerEspera.Enabled = False
-            Guardar_Partida()
+            If Guardar_Partida() = False Then Exit Sub
             Iniciar_Programa()
             Imprimir_Etiqueta()
             PrintPreviewControl1.AutoZoom = True
@@ -447,6 +469,7 @@ Public Class FrMain
                 PrintPreviewControl1.BringToFront()
             End If
             Total_Peso()
+            PesoImpreso = TxtPesoBascula.Text
             TxtPesoBascula.Text = "0.00"
             ' Must stay after the reset to "0.00" above. That assignment fires
             ' TxtPesoBascula_TextChanged, which sets BlnCambio back to True and re-arms the timer;
@@ -620,7 +643,8 @@ Public Class FrMain
     Private Sub TxtPesoBascula_TextChanged(sender As Object, e As EventArgs) Handles TxtPesoBascula.TextChanged
         'Activa bandera para impresion automática y verificar si ya se proceso el ultimo dato.
         If ChkImpAutomatica.Checked = True Then
-            BlnCambio = True
+            ' The printed box's own reading, sent again while the box stays on the scale, is no change.
+            If TxtPesoBascula.Text <> PesoImpreso Then BlnCambio = True
             TimerEspera.Enabled = True
         End If
     End Sub

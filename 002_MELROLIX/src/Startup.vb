@@ -115,8 +115,8 @@ Module Startup
             'Guardo los datos de configuracion del registro
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "Servidor", Servidor)
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "BaseDatos", BaseDatos)
-            My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "Usuario", Usuario)
-            My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "Contraseña", Contraseña)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "Usuario", Encriptar(Usuario))
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Brinovo\MELROLIX", "Contraseña", Encriptar(Contraseña))
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Guardar registro de Windows", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -136,6 +136,8 @@ Module Startup
 
             Estado = "Conectado"
         Catch ex As Exception
+            ' The import that called this stops on the error and shows it.
+            Throw
         End Try
     End Sub
 
@@ -191,6 +193,8 @@ Module Startup
             Estado = "Conectado"
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Inicio de MySQL", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Estado may still say "Conectado" from Firebird, so the import stops on the error itself.
+            Throw
         End Try
     End Sub
 
@@ -483,7 +487,7 @@ Module Startup
     Public Function FormatoTexto(ByVal Dato As String, ByVal Espacios As Short)
         Dim tmp As String = Nothing
         tmp = Dato
-        For i As Short = CShort(Len(Dato)) To Espacios
+        For i As Short = CShort(Len(Dato)) To Espacios - 1
             tmp += " "
         Next
         Return tmp
