@@ -163,6 +163,21 @@ Public Class Configuracion
         Return Mensaje.RTBDisplay.Text
     End Function
 
+    ''' <summary>Herramientas > Importar datos; Antes corre con FrMensajes abierta. Dice si la ventana
+    ''' se cerró sola en los segundos dados; si no, la cierra.</summary>
+    Private Shared Function ImportarHastaCerrar(Forma As FrMain, Segundos As Integer, Optional Antes As Action(Of FrMensajes) = Nothing) As Boolean
+        Dim Cerrada As Boolean
+        AlAbrir(Of FrMensajes)(Sub(f)
+                                   Dim Sola As Boolean
+                                   AddHandler f.FormClosing, Sub() Sola = True
+                                   If Antes IsNot Nothing Then Antes(f)
+                                   Cerrada = Esperar(Function() Sola, Segundos)
+                                   If Not Cerrada Then f.Close()
+                               End Sub)
+        Forma.ImportarDatosToolStripMenuItem.PerformClick()
+        Return Cerrada
+    End Function
+
     ''' <summary>M12: productos y taras se reemplazan con los de MySQL y siguen ahí al volver a arrancar.</summary>
     <Fact>
     Public Sub M12_Importar_productos_y_taras_de_MySQL()
@@ -196,15 +211,7 @@ Public Class Configuracion
             For Each ConSql In {True, False}
                 UsarSQL = ConSql : UsarMySQL = Not ConSql
                 IServidor = If(ConSql, "localhost,1", "localhost") : PtoComm = "1"
-                Dim Cerrada As Boolean
-                AlAbrir(Of FrMensajes)(Sub(f)
-                                           Dim Sola As Boolean
-                                           AddHandler f.FormClosing, Sub() Sola = True
-                                           Cerrada = Esperar(Function() Sola, 30)
-                                           If Not Cerrada Then f.Close()
-                                       End Sub)
-                Forma.ImportarDatosToolStripMenuItem.PerformClick()
-                Assert.True(Cerrada)
+                Assert.True(ImportarHastaCerrar(Forma, 30))
                 FbTran.CommitRetaining()
                 Assert.Equal(Productos.Rows.Count, CInt(Estacion.Consultar("SELECT COUNT(*) FROM PRODUCTOS")))
             Next
@@ -238,18 +245,12 @@ Public Class Configuracion
             Dim Forma As New FrMain
             Forma.Show()
             UsarSQL = True : UsarMySQL = False
-            Dim Texto As String = Nothing, Cerrada As Boolean
+            Dim Texto As String = Nothing
             ' Como en MySQL, la ventana se cierra sola al terminar; si no, la prueba la cierra y falla.
-            AlAbrir(Of FrMensajes)(Sub(f)
-                                       Esperar(Function() f.RTBDisplay.Text.Contains("Proceso finalizado"), 20)
-                                       Texto = f.RTBDisplay.Text
-                                       Dim Sola As Boolean
-                                       AddHandler f.FormClosing, Sub() Sola = True
-                                       Cerrada = Esperar(Function() Sola, 10)
-                                       If Not Cerrada Then f.Close()
-                                   End Sub)
-            Forma.ImportarDatosToolStripMenuItem.PerformClick()
-            Assert.True(Cerrada)
+            Assert.True(ImportarHastaCerrar(Forma, 10, Sub(f)
+                                                           Esperar(Function() f.RTBDisplay.Text.Contains("Proceso finalizado"), 20)
+                                                           Texto = f.RTBDisplay.Text
+                                                       End Sub))
             Assert.Contains("Código:0301-FILETE DE RES", Texto)
             Assert.Empty(Mensajes)
             Estacion.Arrancar()
