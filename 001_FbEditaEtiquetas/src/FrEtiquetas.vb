@@ -242,10 +242,9 @@ Public Class FrEtiquetas
     End Sub
 
     Private Sub Define_Campo()
-        Dim dicLVI As ListView.SelectedListViewItemCollection = ListViewCampos.SelectedItems
         ' With several items selected, the last one wins. With none selected, the loop does not
         ' run and NumReg and Partida keep the previous field.
-        For Each lvi As Object In dicLVI
+        For Each lvi As Object In ListViewCampos.SelectedItems
             NumReg = lvi.index
             ' Partida comes from the item's text, which Cargar_Formato fills from column 10 of the
             ' Formato row.
@@ -395,8 +394,8 @@ Public Class FrEtiquetas
                                     ' LARGO by ALTO, so the QR code is drawn at that size. Its own
                                     ' Try lets one failed QR code report an error while the
                                     ' remaining fields still draw.
-                                    Using qrOrigen As Bitmap = GENERADOR.Write(CodBarras1), qrBojo As Bitmap = New Bitmap(qrOrigen, LgoW, LgoH)
-                                        e.Graphics.DrawImage(qrBojo, Xpos, Ypos)
+                                    Using qrOrigen As Bitmap = GENERADOR.Write(CodBarras1), qrEscalado As Bitmap = New Bitmap(qrOrigen, LgoW, LgoH)
+                                        e.Graphics.DrawImage(qrEscalado, Xpos, Ypos)
                                     End Using
                                 Catch ex1 As Exception
                                     MsgBox(ex1.Message)
@@ -579,8 +578,7 @@ Public Class FrEtiquetas
             Dim Ms As New MemoryStream(Bytes)
             ' The MemoryStream is left open because an Image made by FromStream needs its stream
             ' for as long as the image lives.
-            Dim IMagen As Image = Image.FromStream(Ms)
-            ObtenerBitmapdeBDD = IMagen
+            ObtenerBitmapdeBDD = Image.FromStream(Ms)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Cargar imagen", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try

@@ -50,10 +50,9 @@ Public Class FrListaEtiquetas
     End Sub
     Private Sub Define_Etiqueta()
         Try
-            Dim NvItm As ListView.SelectedListViewItemCollection = ListViewEtiquetas.SelectedItems
             ' When the selection is cleared the loop does not run and the previous format stays
             ' current; with several rows selected, the last one wins.
-            For Each item In NvItm
+            For Each item In ListViewEtiquetas.SelectedItems
                 IdEtiqueta = item.SubItems(0).Text
                 StrDescripcion = item.SubItems(1).Text
                 StrAncho = item.SubItems(2).Text

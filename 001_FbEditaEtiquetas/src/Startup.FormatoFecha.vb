@@ -2,9 +2,7 @@ Imports System.Windows.Forms
 Partial Module Startup
 
     Public Function FormatoFecha(Dato As String)
-        Dim StrFecha As String = Nothing
-        StrFecha = Format(CType(Dato, Date), "ddMM") + Mid(Format(CType(Dato, Date), "yyyy"), 3, 2)
-        Return StrFecha
+        Return Format(CType(Dato, Date), "ddMM") + Mid(Format(CType(Dato, Date), "yyyy"), 3, 2)
     End Function
 
 End Module
