@@ -16,11 +16,9 @@ Public Class CommSerial
     Public Property DisplayWindow As RichTextBox
     Public Property PortName As String
     Public Property BaudRate As Integer = 9600
-    ''' <summary>0 None, 1 Odd, 2 Even.</summary>
-    Public Property Parity As Integer
+    Public Property Parity As Parity
     Public Property DataBits As Integer = 8
-    ''' <summary>1 One, 2 Two.</summary>
-    Public Property StopBits As Integer = 1
+    Public Property StopBits As StopBits = StopBits.One
 
     Public Sub OpenPort()
         ClosePort()
@@ -28,7 +26,7 @@ Public Class CommSerial
             ' En Unix el SerialPort de Mono pide las líneas del módem (DTR) al abrir, y un
             ' pseudoterminal no las tiene: la línea se configura con stty y se lee como archivo.
             Dim Paridad As String = {"-parenb", "parenb parodd", "parenb -parodd"}(Parity)
-            Dim Stty = Process.Start(New ProcessStartInfo("stty", "-F " & PortName & " " & BaudRate & " cs" & DataBits & " " & Paridad & If(StopBits = 2, " cstopb", " -cstopb") & " raw -echo") With {.UseShellExecute = False})
+            Dim Stty = Process.Start(New ProcessStartInfo("stty", "-F " & PortName & " " & BaudRate & " cs" & DataBits & " " & Paridad & If(StopBits = StopBits.Two, " cstopb", " -cstopb") & " raw -echo") With {.UseShellExecute = False})
             Stty.WaitForExit()
             If Stty.ExitCode <> 0 Then Throw New IOException("No se pudo configurar el puerto " & PortName)
             Archivo = New FileStream(PortName, FileMode.Open, FileAccess.ReadWrite)
@@ -36,7 +34,7 @@ Public Class CommSerial
             Lector = New Thread(AddressOf Leer) With {.IsBackground = True}
             Lector.Start()
         Else
-            Puerto = New SerialPort(PortName, BaudRate, CType(Parity, IO.Ports.Parity), DataBits, CType(StopBits, IO.Ports.StopBits))
+            Puerto = New SerialPort(PortName, BaudRate, Parity, DataBits, StopBits)
             AddHandler Puerto.DataReceived, Sub() Mostrar(Puerto.ReadExisting())
             Puerto.Open()
         End If

@@ -319,8 +319,7 @@ Public Class FrConfig
             FbComando.CommandText = StrCadena
             Dim bytesImagen As Byte() = FbComando.ExecuteScalar()
             Dim streamimagen As New MemoryStream(bytesImagen)
-            Dim img As Image = Image.FromStream(streamimagen)
-            Return img
+            Return Image.FromStream(streamimagen)
         Catch ex As Exception
             Return Nothing
         End Try

@@ -11,12 +11,9 @@ Public Class FrConsulta
     End Sub
 
     Private Sub FrConsulta_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim Sql As String
-
-        Sql = Buscar
         ' In Visual Basic an empty string equals Nothing, so an empty Buscar also lists every
         ' product.
-        If Sql = Nothing Then
+        If Buscar = Nothing Then
             StrCadena = "SELECT CODIGO,DESCRIPCION FROM PRODUCTOS"
         Else
             ' Doubling single quotes keeps a code containing one inside the literal; only an exact
@@ -52,11 +49,9 @@ Public Class FrConsulta
     End Sub
 
     Private Sub Define_Producto()
-        Dim reader As ListView.SelectedListViewItemCollection
-        reader = ListView1.SelectedItems
         ' With several items selected the last one wins; an empty selection keeps the previous
         ' values.
-        For Each i In reader
+        For Each i In ListView1.SelectedItems
             NumPlu = i.SubItems(0).Text
             Descripcion = i.SubItems(1).Text
         Next

@@ -59,22 +59,22 @@ Public Class FrMain
             PtoSerial.DisplayWindow = RTBDisplay
             PtoSerial.PortName = PtoBascula
             PtoSerial.BaudRate = BauBascula
-            ' Parity names map to 0 None, 1 Odd, 2 Even. Any other name leaves the previous
-            ' setting in place, and the same holds for stop bits.
+            ' Any other parity name leaves the previous setting in place, and the same holds for
+            ' stop bits.
             Select Case ParBascula
                 Case "None"
-                    PtoSerial.Parity = 0
+                    PtoSerial.Parity = IO.Ports.Parity.None
                 Case "Even"
-                    PtoSerial.Parity = 2
+                    PtoSerial.Parity = IO.Ports.Parity.Even
                 Case "Odd"
-                    PtoSerial.Parity = 1
+                    PtoSerial.Parity = IO.Ports.Parity.Odd
             End Select
             PtoSerial.DataBits = BitBascula
             Select Case StoBascula
                 Case "One"
-                    PtoSerial.StopBits = 1
+                    PtoSerial.StopBits = IO.Ports.StopBits.One
                 Case "Two"
-                    PtoSerial.StopBits = 2
+                    PtoSerial.StopBits = IO.Ports.StopBits.Two
             End Select
             'Enciende Báscula
             PtoSerial.OpenPort()
@@ -94,18 +94,18 @@ Public Class FrMain
             PtoSerial.BaudRate = BauPlataforma
             Select Case ParPlataforma
                 Case "None"
-                    PtoSerial.Parity = 0
+                    PtoSerial.Parity = IO.Ports.Parity.None
                 Case "Even"
-                    PtoSerial.Parity = 2
+                    PtoSerial.Parity = IO.Ports.Parity.Even
                 Case "Odd"
-                    PtoSerial.Parity = 1
+                    PtoSerial.Parity = IO.Ports.Parity.Odd
             End Select
             PtoSerial.DataBits = BitPlataforma
             Select Case StoPlataforma
                 Case "One"
-                    PtoSerial.StopBits = 1
+                    PtoSerial.StopBits = IO.Ports.StopBits.One
                 Case "Two"
-                    PtoSerial.StopBits = 2
+                    PtoSerial.StopBits = IO.Ports.StopBits.Two
             End Select
             PtoSerial.OpenPort()
             ToolStripStatusLabel4.Image = My.Resources.network_connect
@@ -398,7 +398,7 @@ Public Class FrMain
 
 #End Region
 
-#Region "Paltaforma"
+#Region "Plataforma"
 
     Private Sub mnuOpciones_Plataforma_Click(sender As Object, e As EventArgs) Handles mnuOpciones_Plataforma.Click
         ' Only one device may hold PtoSerial, so the scale is released before the platform is
