@@ -2,7 +2,7 @@ Imports MELROLIX
 Imports FirebirdSql.Data.FirebirdClient
 
 ''' <summary>
-''' Parte 002: configuración (M11) e importación de datos (M12), en FrMain abierto detrás de la
+''' Parte 002: configuración e importación de datos, en FrMain abierto detrás de la
 ''' comprobación de la licencia tras los pasos de arranque del programa.
 ''' </summary>
 Public Class Configuracion
@@ -68,9 +68,9 @@ Public Class Configuracion
         Return Archivo
     End Function
 
-    ''' <summary>M11: FrConfig muestra PARAMETROS; lo cambiado sigue ahí al volver a arrancar.</summary>
+    ''' <summary>FrConfig muestra PARAMETROS; lo cambiado sigue ahí al volver a arrancar.</summary>
     <Fact>
-    Public Sub M11_Configuracion_muestra_y_guarda_los_parametros()
+    Public Sub Configuracion_muestra_y_guarda_los_parametros()
         Dim Antes = Tabla("SELECT * FROM PARAMETROS")
         Try
             Dim Forma As New FrMain
@@ -112,10 +112,10 @@ Public Class Configuracion
         End Try
     End Sub
 
-    ''' <summary>M11: logos agregados desde un archivo, reemplazados y borrados, en la lista y la imagen,
+    ''' <summary>Logos agregados desde un archivo, reemplazados y borrados, en la lista y la imagen,
     ''' y así siguen al volver a arrancar.</summary>
     <Fact>
-    Public Sub M11_Logos_se_agregan_reemplazan_y_borran()
+    Public Sub Logos_se_agregan_reemplazan_y_borran()
         Dim Nombre = "logo" & Guid.NewGuid().ToString("N").Substring(0, 6) & ".png"
         Dim Carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "logos_" & Nombre)).FullName
         Dim Rojo = Imagen(IO.Path.Combine(Carpeta, Nombre), Drawing.Color.Red, 400)
@@ -178,9 +178,9 @@ Public Class Configuracion
         Return Cerrada
     End Function
 
-    ''' <summary>M12: productos y taras se reemplazan con los de MySQL y siguen ahí al volver a arrancar.</summary>
+    ''' <summary>Productos y taras se reemplazan con los de MySQL y siguen ahí al volver a arrancar.</summary>
     <Fact>
-    Public Sub M12_Importar_productos_y_taras_de_MySQL()
+    Public Sub Importar_productos_y_taras_de_MySQL()
         Dim Productos = Tabla("SELECT * FROM PRODUCTOS"), Taras = Tabla("SELECT * FROM TARA")
         Try
             Dim Forma As New FrMain
@@ -200,10 +200,10 @@ Public Class Configuracion
         End Try
     End Sub
 
-    ''' <summary>M12: si el servidor de origen no responde, la importación se detiene, la ventana se
+    ''' <summary>Si el servidor de origen no responde, la importación se detiene, la ventana se
     ''' cierra sola y los productos siguen ahí.</summary>
     <Fact>
-    Public Sub M12_Sin_servidor_de_origen_no_se_borran_los_productos()
+    Public Sub Sin_servidor_de_origen_no_se_borran_los_productos()
         Dim Productos = Tabla("SELECT * FROM PRODUCTOS")
         Try
             Dim Forma As New FrMain
@@ -237,9 +237,9 @@ Public Class Configuracion
         Assert.Equal(Productos, Estacion.Consultar("SELECT COUNT(*) FROM PRODUCTOS"))
     End Sub
 
-    ''' <summary>M12: con USARSQL, los productos vienen del servidor SQL (el sustituto TDS de stubs/).</summary>
+    ''' <summary>Con USARSQL, los productos vienen del servidor SQL (el sustituto TDS de stubs/).</summary>
     <Fact>
-    Public Sub M12_Importar_productos_de_SQL_Server()
+    Public Sub Importar_productos_de_SQL_Server()
         Dim Productos = Tabla("SELECT * FROM PRODUCTOS")
         Try
             Dim Forma As New FrMain

@@ -12,9 +12,9 @@ Public Class Editor
         Limpiar()
     End Sub
 
-    ''' <summary>E1: al cargar, FrEtiquetas lee el registro, se conecta y carga lo de la base.</summary>
+    ''' <summary>Al cargar, FrEtiquetas lee el registro, se conecta y carga lo de la base.</summary>
     <Fact>
-    Public Sub E1_FrEtiquetas_carga_parametros_codigos_y_productos()
+    Public Sub FrEtiquetas_carga_parametros_codigos_y_productos()
         Dim Forma As New FrEtiquetas
         Forma.Show()
         Esperar(Function() Forma.LstFuente.Items.Count > 0)
@@ -26,9 +26,9 @@ Public Class Editor
         Assert.Equal(Forma.SYSDBA.Tables("Productos").Rows.Count, Forma.BindingSourceProductos.Count)
     End Sub
 
-    ''' <summary>E9: Configuración pide FrLogin; con el usuario y la contraseña correctos abre FrConfig.</summary>
+    ''' <summary>Configuración pide FrLogin; con el usuario y la contraseña correctos abre FrConfig.</summary>
     <Fact>
-    Public Sub E9_Configuracion_pide_acceso_y_abre_FrConfig()
+    Public Sub Configuracion_pide_acceso_y_abre_FrConfig()
         Dim Forma As New FrEtiquetas
         Forma.Show()
         Dim Abierta As Boolean = False
@@ -150,10 +150,10 @@ Public Class Editor
         Return Cuenta
     End Function
 
-    ''' <summary>E2 y E3: Nuevo guarda un formato que Abrir lista; editarlo desde la lista lo cambia, y
+    ''' <summary>Nuevo guarda un formato que Abrir lista; editarlo desde la lista lo cambia, y
     ''' Aceptar carga sus campos.</summary>
     <Fact>
-    Public Sub E2_E3_Nuevo_formato_se_lista_se_edita_y_se_abre()
+    Public Sub Nuevo_formato_se_lista_se_edita_y_se_abre()
         Dim Forma = AbrirEditor()
         Dim Nombre = "PRUEBA " & Guid.NewGuid().ToString("N").Substring(0, 8)
         ' Un ancho que no es número no se guarda: se avisa y el diálogo sigue abierto.
@@ -192,10 +192,10 @@ Public Class Editor
         Assert.Empty(Mensajes)
     End Sub
 
-    ''' <summary>E4, E5 y E6: agregar cada clase de campo por el menú y por el botón, editar uno y
+    ''' <summary>Agregar cada clase de campo por el menú y por el botón, editar uno y
     ''' volver a verlo igual, y borrarlo tras la pregunta.</summary>
     <Fact>
-    Public Sub E4_E5_E6_Agregar_editar_y_borrar_campos()
+    Public Sub Agregar_editar_y_borrar_campos()
         Dim Forma = AbrirEditor()
         AbrirFormato(Forma, NuevoFormato(Forma, "CAMPOS " & Guid.NewGuid().ToString("N").Substring(0, 8)))
         For Each Opcion In {Forma.TextoToolStripMenuItem, Forma.ImagenToolStripMenuItem, Forma.CodigoDeBarrasToolStripMenuItem, Forma.LineaToolStripMenuItem, Forma.RecuadroToolStripMenuItem,
@@ -274,9 +274,9 @@ Public Class Editor
         Assert.Equal({"SIN USO", "{RECUADRO}", "NUEVO"}, Textos(Forma))
     End Sub
 
-    ''' <summary>E7: la vista previa dibuja texto, línea, recuadro, cada código de barras y el logo.</summary>
+    ''' <summary>La vista previa dibuja texto, línea, recuadro, cada código de barras y el logo.</summary>
     <Fact>
-    Public Sub E7_Vista_previa_dibuja_cada_campo()
+    Public Sub Vista_previa_dibuja_cada_campo()
         Dim Forma = AbrirEditor()
         Dim Pagina As Bitmap
         For Each Numero In {"1", "2"}
@@ -297,9 +297,9 @@ Public Class Editor
         Next
     End Sub
 
-    ''' <summary>E8: Mostrar datos llena la vista previa con el producto que marca el navegador.</summary>
+    ''' <summary>Mostrar datos llena la vista previa con el producto que marca el navegador.</summary>
     <Fact>
-    Public Sub E8_Vista_previa_con_datos_recorre_los_productos()
+    Public Sub Vista_previa_con_datos_recorre_los_productos()
         Dim Forma = AbrirEditor()
         AbrirFormato(Forma, "1")
         Forma.ToolStripVistaPrevia.PerformClick()

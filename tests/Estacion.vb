@@ -28,9 +28,9 @@ Public Class Estacion
         Return FbComando.ExecuteScalar()
     End Function
 
-    ''' <summary>M1: FrLicencia muestra el código de bloqueo de esta máquina y la fecha de prueba.</summary>
+    ''' <summary>FrLicencia muestra el código de bloqueo de esta máquina y la fecha de prueba.</summary>
     <Fact>
-    Public Sub M1_FrLicencia_muestra_codigo_de_bloqueo_y_fecha()
+    Public Sub FrLicencia_muestra_codigo_de_bloqueo_y_fecha()
         Assert.Equal(CodigoBloqueo, Consultar("SELECT CODIGO FROM LICENCIA"))
         Using Forma As New FrLicencia
             Forma.Show()
@@ -46,7 +46,7 @@ Public Class Estacion
     <InlineData("ABC123")>
     <InlineData("OTRA MAQUINA")>
     <InlineData("0123456789ABCDEFGHIJKLMN")>
-    Public Sub M1_una_clave_incorrecta_se_rechaza(Clave As String)
+    Public Sub Una_clave_incorrecta_se_rechaza(Clave As String)
         If Clave = "OTRA MAQUINA" Then Clave = Encriptar(Clave)
         Dim Guardada = Consultar("SELECT ACTIVACION FROM LICENCIA")
         Using Forma As New FrLicencia
@@ -61,9 +61,9 @@ Public Class Estacion
         Assert.False(MELROLIX.My.MySettings.Default.Activado)
     End Sub
 
-    ''' <summary>M2: FrMain carga parámetros, el formato elegido, el lote de hoy y la impresora.</summary>
+    ''' <summary>FrMain carga parámetros, el formato elegido, el lote de hoy y la impresora.</summary>
     <Fact>
-    Public Sub M2_FrMain_carga_los_datos_de_demostracion()
+    Public Sub FrMain_carga_los_datos_de_demostracion()
         Dim Cajas = Consultar("SELECT COUNT(*) FROM CAJAS WHERE LOTE='" & Format(Today, "ddMMyy") & "'")
         Using Forma As New FrMain
             Forma.Show()
@@ -118,9 +118,9 @@ Public Class Estacion
         Proceso.WaitForExit()
     End Sub
 
-    ''' <summary>M3 y M4: producto por su código (Enter) y desde FrConsulta; tara desde FrTara.</summary>
+    ''' <summary>Producto por su código (Enter) y desde FrConsulta; tara desde FrTara.</summary>
     <Fact>
-    Public Sub M3_M4_Producto_por_codigo_y_de_la_lista_y_tara()
+    Public Sub Producto_por_codigo_y_de_la_lista_y_tara()
         Dim Forma = AbrirEstacion()
         Forma.TxtNumPlu.Text = "102"
         Invocar(Forma.TxtNumPlu, "OnKeyDown", New KeyEventArgs(Keys.Enter))
@@ -148,9 +148,9 @@ Public Class Estacion
         Assert.Empty(Mensajes)
     End Sub
 
-    ''' <summary>M5: las dos fechas desde el calendario.</summary>
+    ''' <summary>Las dos fechas desde el calendario.</summary>
     <Fact>
-    Public Sub M5_Fechas_desde_el_calendario()
+    Public Sub Fechas_desde_el_calendario()
         Dim Forma = AbrirEstacion()
         Forma.Button1.PerformClick()
         Assert.True(Forma.MonthCalendar1.Visible)
@@ -163,10 +163,10 @@ Public Class Estacion
         Assert.Equal("19/01/2027", Forma.TxtFechaCaducidad.Text)
     End Sub
 
-    ''' <summary>M6: ACEPTAR guarda la caja con el número siguiente del lote, imprime la etiqueta y
+    ''' <summary>ACEPTAR guarda la caja con el número siguiente del lote, imprime la etiqueta y
     ''' renueva la cuenta; la siguiente lleva el número que sigue, también tras volver a arrancar.</summary>
     <Fact>
-    Public Sub M6_Aceptar_guarda_la_caja_imprime_y_cuenta()
+    Public Sub Aceptar_guarda_la_caja_imprime_y_cuenta()
         Dim Forma = AbrirEstacion()
         Dim Antes = Cajas()
         Dim PdfAntes = Impresos()
@@ -197,11 +197,11 @@ Public Class Estacion
         Assert.Equal(Antes + 2, Consultar("SELECT CAJA FROM CAJAS WHERE IDPROD='104' AND LOTE='" & Format(Today, "ddMMyy") & "' ORDER BY IDCAJA DESC ROWS 1"))
     End Sub
 
-    ''' <summary>M6: cada ACEPTAR en la misma ventana manda su propia etiqueta a la impresora, con su
+    ''' <summary>Cada ACEPTAR en la misma ventana manda su propia etiqueta a la impresora, con su
     ''' número de caja, aunque el logo del formato no esté en LOGOS. Sin producto, o si la caja no se
     ''' guarda, no hay caja ni etiqueta.</summary>
     <Fact>
-    Public Sub M6_Cada_Aceptar_imprime_su_etiqueta()
+    Public Sub Cada_Aceptar_imprime_su_etiqueta()
         Dim Forma = AbrirEstacion()
         Dim Antes = Cajas(), PdfInicio = Impresos()
         Forma.cmdAceptar.PerformClick()
@@ -234,10 +234,10 @@ Public Class Estacion
         Assert.Equal(2, Impresos().Except(PdfInicio).Count())
     End Sub
 
-    ''' <summary>M7 y M8: el peso llega por el puerto de la báscula; con impresión automática, un
+    ''' <summary>El peso llega por el puerto de la báscula; con impresión automática, un
     ''' peso nuevo guarda e imprime una caja.</summary>
     <Fact>
-    Public Sub M7_M8_Bascula_y_impresion_automatica()
+    Public Sub Bascula_y_impresion_automatica()
         Dim Bascula = Alimentador(PtoBascula)
         Try
             Dim Forma = AbrirEstacion()
@@ -277,9 +277,9 @@ Public Class Estacion
         End Try
     End Sub
 
-    ''' <summary>M9: Opciones > Plataforma abre el puerto de la plataforma, y la báscula lo deja.</summary>
+    ''' <summary>Opciones > Plataforma abre el puerto de la plataforma, y la báscula lo deja.</summary>
     <Fact>
-    Public Sub M9_Plataforma()
+    Public Sub Plataforma_abre_su_puerto()
         Dim Plataforma = Alimentador(PtoPlataforma)
         Try
             Dim Forma = AbrirEstacion()
@@ -297,10 +297,10 @@ Public Class Estacion
         End Try
     End Sub
 
-    ''' <summary>M10 y M13: Ver > Listado muestra las cajas del lote, Ver > Etiqueta la vista previa;
+    ''' <summary>Ver > Listado muestra las cajas del lote, Ver > Etiqueta la vista previa;
     ''' Salir pregunta y con No sigue abierto.</summary>
     <Fact>
-    Public Sub M10_M13_Listado_etiqueta_y_salir()
+    Public Sub Listado_etiqueta_y_salir()
         Dim Forma = AbrirEstacion()
         Forma.TxtNumPlu.Text = "101"
         Forma.TxtDescripcion.Text = "POLLO ENTERO"
